@@ -1,0 +1,294 @@
+Imports System.IO
+
+Partial Public Class mitefc
+    Inherits System.Windows.Forms.Form
+
+    Public EvdaLix As Boolean
+
+    Private Sub mitefc_DragDrop(sender As Object, e As DragEventArgs) Handles Me.DragDrop
+    End Sub
+
+    Private Sub mitefc_DragEnter(sender As Object, e As DragEventArgs) Handles Me.DragEnter
+    End Sub
+
+    Private Sub mitefc_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Each of these lists needs at least three items, or setting SelectedIndex throws. The
+        ' boxes are then disabled with that choice fixed.
+        ComboBoxYeShi.SelectedIndex = 2
+        ComboBoxTiaoYue.SelectedIndex = 2
+        ComboBoxSuDu.SelectedIndex = 2
+        ComboBoxYinShen.SelectedIndex = 2
+        ComboBoxShuiXia.SelectedIndex = 2
+        ComboBoxLiLiang.SelectedIndex = 2
+        ComboBoxShengMing.SelectedIndex = 2
+        ComboBoxKangXing.SelectedIndex = 2
+        ComboBoxKangHuo.SelectedIndex = 2
+        ComboBoxJiPo.SelectedIndex = 2
+        ComboBoxBaoHe.SelectedIndex = 2
+        ComboBoxShunJianZhiLiaoB.SelectedIndex = 2
+
+        ComboBoxYeShi.Enabled = False
+        ComboBoxTiaoYue.Enabled = False
+        ComboBoxSuDu.Enabled = False
+        ComboBoxYinShen.Enabled = False
+        ComboBoxShuiXia.Enabled = False
+        ComboBoxLiLiang.Enabled = False
+        ComboBoxShengMing.Enabled = False
+        ComboBoxKangXing.Enabled = False
+        ComboBoxKangHuo.Enabled = False
+        ComboBoxJiPo.Enabled = False
+        ComboBoxBaoHe.Enabled = False
+        ComboBoxShunJianZhiLiaoB.Enabled = False
+        Me.Show()
+        ' This list needs at least six items for index 5.
+        ComboBoxH.SelectedIndex = 5
+        ComboBoxS1.SelectedIndex = 0
+        ComboBoxWalkSpeed.SelectedIndex = 0
+        ComboBoxQuality.SelectedIndex = 0
+        Dim EnvironmentVariable As String
+        EnvironmentVariable = Environment.GetEnvironmentVariable("USERNAME")
+        ' The username match is case-sensitive and accepts only these two spellings.
+        If EnvironmentVariable = "evdalix" Or EnvironmentVariable = "Evdalix" Then GroupBoxTest.Visible = True
+
+        Me.EvdaLix = False
+        RichTextBox1.Visible = False
+        GetMyE()
+        GetYaoID()
+        GetBUFF()
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Dim strDateTime As String
+        Dim strDate As String
+        strDateTime = Format(Now(), "yyyy_MM_dd_HH_mm_ss")
+        strDate = Application.StartupPath & "\level.dat" '当前目录
+        Dim dfe As String
+        dfe = Path.GetFileName(strDate)
+        If Not System.IO.File.Exists(Application.StartupPath & "\level.dat") Then
+            MsgBox("程序目录下，存档文件不存在")
+        Else
+            dfe = strDateTime & "_level.dat"
+            Dim strBak As String
+            strBak = Application.StartupPath & "\【备份】\" & dfe
+            ' Two backups taken within the same second get the same name, and CopyFile without
+            ' overwrite then throws; this copy sits outside the Try, so that error is not caught
+            ' below.
+            My.Computer.FileSystem.CopyFile(strDate, strBak)
+            Try
+                Dim NO大后缀 As String
+                Dim dat_path_ As String
+                Dim gz_path_ As String
+                NO大后缀 = Application.StartupPath & "\level"
+                dat_path_ = Application.StartupPath & "\level.dat"
+                gz_path_ = Application.StartupPath & "\level.gz"
+                ' The file is renamed to .gz only for DecompressFile and renamed back afterwards.
+                ' If decompression throws, the rename back is skipped and only level.gz stays on
+                ' disk until it is renamed by hand.
+                My.Computer.FileSystem.RenameFile(dat_path_, "level.gz")
+                ' The unpacked data goes to "level" with no extension. Button4_Click packs that
+                ' same file back.
+                ModuleZip.DecompressFile(gz_path_, NO大后缀)
+                My.Computer.FileSystem.RenameFile(gz_path_, "level.dat")
+            Catch ex As Exception
+                MsgBox(ex)
+            End Try
+
+            If Not EvdaLix Then
+                RunBatDe()
+            End If
+        End If
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        Try
+            Dim NO大后缀 As String
+            Dim gz_path_ As String
+            NO大后缀 = Application.StartupPath & "\level"
+            If Not File.Exists(NO大后缀) Then
+                MsgBox("程序目录未发现level临时文件，请先去B站看本软件教程再使用", , "防呆检测")
+                Exit Sub
+            End If
+            gz_path_ = Application.StartupPath & "\level.gz"
+            If My.Computer.FileSystem.FileExists(Application.StartupPath & "\level.dat") Then
+                ' Once this delete runs, a failed CompressFile leaves no level.dat. The
+                ' timestamped copy in 【备份】 is then the only saved state.
+                My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\level.dat")
+            End If
+            ModuleZip.CompressFile(NO大后缀, gz_path_)
+            My.Computer.FileSystem.RenameFile(gz_path_, "level.dat")
+        Catch ex As Exception
+            MsgBox(ex)
+        End Try
+        If Not EvdaLix Then
+            RunBatCe()
+        End If
+    End Sub
+
+    Private Function ReloadE2(id As Integer)
+        ' Grows the array to hold 16 slots per id, keeping earlier entries. For example, id = 2
+        ' gives 48 slots and fills indices 32–47. A smaller id than before truncates the array.
+        ' Offsets 4, 5 and 12 are left unset here.
+        ReDim Preserve myE2(16 * (id + 1) - 1)
+        myE2(id * 16 + 0) = "03"
+        myE2(id * 16 + 1) = "6C"
+        myE2(id * 16 + 2) = "76"
+        myE2(id * 16 + 3) = "6C"
+        myE2(id * 16 + 6) = "7E"
+        myE2(id * 16 + 7) = "00"
+        myE2(id * 16 + 8) = "02"
+        myE2(id * 16 + 9) = "69"
+        myE2(id * 16 + 10) = "64"
+        myE2(id * 16 + 11) = "00"
+        myE2(id * 16 + 13) = "00"
+        myE2(id * 16 + 14) = "7E"
+        myE2(id * 16 + 15) = "00"
+        Return id
+    End Function
+    ''' <summary>
+    ''' Returns the value as hex padded to at least four digits, for example "255" gives "FF" and
+    ''' then "00FF". Non-numeric input returns "0000". Negative input gives the 16-digit
+    ''' two's-complement form of a Long, for example "-1" gives "FFFFFFFFFFFFFFFF".
+    ''' </summary>
+    Private Function CheckNum(Num As String)
+        Dim IsError As Boolean = False
+        If Not IsNumeric(Num) Then
+            IsError = True
+            CheckNum = "0000"
+        Else
+            Dim lng As Long
+            ' CInt throws for values outside the Integer range before the 32767 check runs. Inside
+            ' that range, an out-of-range value still returns its hex and only raises the flag.
+            lng = Math.Abs(CInt(Num))
+            If lng > 32767 Then IsError = True
+            CheckNum = Hex(CLng(Num))
+            If Len(CheckNum) < 4 Then
+                For i As Integer = 1 To 4 - Len(CheckNum)
+                    CheckNum = "0" & CheckNum
+                Next
+            End If
+        End If
+        ' This flag is overwritten on every call, so callers must read it straight after the call
+        ' that set it.
+        bln_EnNum = IsError
+        Return CheckNum '将Hex(Num)返还
+    End Function
+
+    ''' <summary>
+    ''' The captions must stay in step with the index dispatch in ButtonXiuGai_Click.
+    ''' </summary>
+    Private Sub TabControl1_Selected(sender As Object, e As TabControlEventArgs) Handles TabControl1.Selected
+        Select Case TabControl1.SelectedIndex
+            Case 0
+                ButtonXiuGai.Text = "读取"
+                ButtonClear.Visible = False
+            Case 1
+                ButtonXiuGai.Text = "修改"
+                ButtonClear.Visible = False
+            Case 2
+                ButtonXiuGai.Text = "附魔"
+                ButtonClear.Visible = True
+            Case 3
+                ButtonXiuGai.Text = "添加"
+                ButtonClear.Visible = True
+            Case 4
+                ButtonXiuGai.Text = "转换"
+                ButtonClear.Visible = False
+            Case 5
+                ButtonXiuGai.Text = "关闭"
+                ButtonClear.Visible = False
+        End Select
+    End Sub
+
+    Private Sub ButtonXiuGai_Click(sender As Object, e As EventArgs) Handles ButtonXiuGai.Click
+        Dim strDateTime As String
+        strDateTime = Format(Now(), "yyyy_MM_dd_HH_mm_ss")
+        ' The timestamp has one-second resolution, so a click in the same clock second as the last
+        ' finished run is refused.
+        If strBUTTONClick = strDateTime Then
+            MsgBox("你按的太快啦！o(╥﹏╥)o")
+        Else
+            ButtonXiuGai.Enabled = False
+            Select Case TabControl1.SelectedIndex
+                Case 0
+                    ButtonT0_Click(sender, e)
+                Case 1
+                    ButtonT1_Click(sender, e)
+                Case 2
+                    ButtonT2_Click(sender, e)
+                Case 3
+                    ButtonT3_Click(sender, e)
+                Case 4
+                    ButtonT4_Click(sender, e)
+                Case 5
+                    ButtonT5_Click(sender, e)
+            End Select
+            ButtonXiuGai.Enabled = True
+            ' The stamp is taken after the handler returns, so the one-second window starts at the
+            ' end of the work, not at the click.
+            strBUTTONClick = Format(Now(), "yyyy_MM_dd_HH_mm_ss")
+        End If
+    End Sub
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        '第一步，备份原级。dat
+        '第二步，复制原级。dat为原级-yyyy-MM-dd-HH-mm-ss.dat
+        '第三步，原级.dat改名为原级.gz
+        '第四部，解压原级.gz为原级
+        '第五部，原级.gz改名为原级.dat
+        '------第一部，确认时间日期------
+        Dim strDateTime As String
+        Dim strDate As String
+        strDateTime = Format(Now(), "yyyy_MM_dd_HH_mm_ss")
+        ' The file name comes from TextBox1 as typed. An empty box gives "\.dat".
+        strDate = Application.StartupPath & "\" & TextBox1.Text & ".dat" '当前目录
+        '------第二步，复制原级。dat为原级-yyyy-MM-dd-HH-mm-ss.dat------
+
+        If Not System.IO.File.Exists(Application.StartupPath & "\" & TextBox1.Text & ".dat") Then
+            MsgBox("程序目录下，" & TextBox1.Text & ".dat存档文件不存在")
+        Else
+            Dim dfe As String
+            dfe = strDateTime & "_" & TextBox1.Text & ".dat"
+            Dim strBak As String
+            strBak = Application.StartupPath & "\【备份】\" & dfe
+            My.Computer.FileSystem.CopyFile(strDate, strBak)
+            '------第三（二）步，原级.dat改名为原级.gz------
+            Try
+                Dim NO大后缀 As String
+                Dim dat_path_ As String
+                Dim gz_path_ As String
+                NO大后缀 = Application.StartupPath & "\" & TextBox1.Text
+                dat_path_ = Application.StartupPath & "\" & TextBox1.Text & ".dat"
+                gz_path_ = Application.StartupPath & "\" & TextBox1.Text & ".gz"
+                My.Computer.FileSystem.RenameFile(dat_path_, TextBox1.Text & ".gz")
+                '------第四部，解压原级.gz为原级------
+                ModuleZip.DecompressFile(gz_path_, NO大后缀)
+                '------第五（三）部，原级.gz改名为原级.dat------
+                My.Computer.FileSystem.RenameFile(gz_path_, TextBox1.Text & ".dat")
+            Catch ex As Exception
+                MsgBox(ex)
+            End Try
+        End If
+    End Sub
+
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+        Try
+            Dim NO大后缀 As String
+            Dim gz_path_ As String
+            NO大后缀 = Application.StartupPath & "\" & TextBox1.Text
+            ' This checks the unpacked file named in TextBox1, even though the message names
+            ' level.
+            If Not File.Exists(NO大后缀) Then
+                MsgBox("程序目录未发现level临时文件，请先去B站看本软件教程再使用", , "防呆检测")
+                Exit Sub
+            End If
+            gz_path_ = Application.StartupPath & "\" & TextBox1.Text & ".gz"
+            If My.Computer.FileSystem.FileExists(Application.StartupPath & "\" & TextBox1.Text & ".dat") Then
+                My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\" & TextBox1.Text & ".dat")
+            End If
+            ModuleZip.CompressFile(NO大后缀, gz_path_)
+            My.Computer.FileSystem.RenameFile(gz_path_, TextBox1.Text & ".dat")
+        Catch ex As Exception
+            MsgBox(ex)
+        End Try
+    End Sub
+
+End Class
