@@ -43,7 +43,7 @@ Module ModuleBat
 
         Dim p As Process
         ' studentid is passed as the argument "2". The script never reads %1.
-        p = System.Diagnostics.Process.Start(System.Windows.Forms.Application.StartupPath & "\decom.bat", studentid)
+        p = System.Diagnostics.Process.Start("cmd", "/c """ & System.Windows.Forms.Application.StartupPath & "\decom.bat"" " & studentid)
         ' This blocks the calling thread, including the form when called from it, until the batch
         ' window closes.
         p.WaitForExit()     '等待bat运行完毕，代码执行到这里停止
@@ -88,7 +88,7 @@ Module ModuleBat
         Dim studentid As Integer = 2
 
         Dim p As Process
-        p = System.Diagnostics.Process.Start(System.Windows.Forms.Application.StartupPath & "\com.bat", studentid)
+        p = System.Diagnostics.Process.Start("cmd", "/c """ & System.Windows.Forms.Application.StartupPath & "\com.bat"" " & studentid)
         p.WaitForExit()     '等待bat运行完毕，代码执行到这里停止
         p.Close()
         Return 0

@@ -1,0 +1,72 @@
+''' <summary>
+''' Drives the main form as a player does: the form is made and shown as the program shows it,
+''' a button is clicked, and every MsgBox that the click opens is closed and kept as
+''' "title|text", so that error paths can be read without blocking.
+''' </summary>
+Public Class FormDriver
+    Implements IDisposable
+
+    Public ReadOnly Form As mitefc
+    Public ReadOnly Boxes As New List(Of String)
+    Private WithEvents Closer As New Timer With {.Interval = 50}
+
+    Public Sub New()
+        Form = New mitefc()
+        Form.Show()
+        Application.DoEvents()
+    End Sub
+
+    Public Function Find(Of T As Control)(name As String) As T
+        Return DirectCast(Form.Controls.Find(name, True).Single(), T)
+    End Function
+
+    Public Sub Tick(ParamArray names As String())
+        For Each name In names
+            Find(Of CheckBox)(name).Checked = True
+        Next
+    End Sub
+
+    Public Sub Type(name As String, text As String)
+        Find(Of TextBox)(name).Text = text
+    End Sub
+
+    Public Sub SelectTab(tab As Integer)
+        Find(Of TabControl)("TabControl1").SelectedIndex = tab
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Selects the tab and clicks 操作, with no stamp left from an earlier click.</summary>
+    Public Sub Run(tab As Integer)
+        SelectTab(tab)
+        Form.strBUTTONClick = Nothing
+        Click("ButtonXiuGai")
+    End Sub
+
+    Public Sub Click(name As String)
+        Boxes.Clear()
+        Closer.Start()
+        Find(Of Button)(name).PerformClick()
+        Closer.Stop()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>The one MsgBox that the last click opened, as "title|text".</summary>
+    Public ReadOnly Property Box As String
+        Get
+            Return Boxes.Single()
+        End Get
+    End Property
+
+    Private Sub Closer_Tick(sender As Object, e As EventArgs) Handles Closer.Tick
+        For Each shown In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+            Dim text = shown.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Boxes.Add(shown.Text & "|" & CStr(text.GetValue(shown)))
+            shown.Close()
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Closer.Dispose()
+        Form.Dispose()
+    End Sub
+End Class

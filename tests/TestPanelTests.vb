@@ -1,0 +1,52 @@
+''' <summary>The panel 测试专用, shown to the user evdalix: unpack and pack a save by hand.</summary>
+Public Class TestPanelTests
+
+    Private Shared Function PanelDriver() As FormDriver
+        Dim user = Environment.GetEnvironmentVariable("USERNAME")
+        Environment.SetEnvironmentVariable("USERNAME", "evdalix")
+        Try
+            Return New FormDriver()
+        Finally
+            Environment.SetEnvironmentVariable("USERNAME", user)
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub DecryptAndEncryptLevelRunTheirBatches()
+        Dim save As New TestSave()
+        save.Write()
+        Using app = PanelDriver()
+            app.Click("Button1")
+            Assert.Empty(app.Boxes)
+            Assert.Equal(save.Bytes(), File.ReadAllBytes(Path.Combine(TestSave.Folder, "level")))
+            Assert.False(File.Exists(Path.Combine(TestSave.Folder, "decom.bat")))
+
+            save.Experience = 900
+            File.WriteAllBytes(Path.Combine(TestSave.Folder, "level"), save.Bytes())
+            app.Click("Button4")
+            Assert.Empty(app.Boxes)
+            Assert.Equal(save.Bytes(), TestSave.Read())
+            Assert.False(File.Exists(Path.Combine(TestSave.Folder, "com.bat")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DecryptAndEncryptANamedSave()
+        Dim save As New TestSave()
+        save.Write()
+        Dim named = Path.Combine(TestSave.Folder, "200")
+        File.Move(TestSave.LevelDat, named & ".dat")
+        Using app = PanelDriver()
+            app.Click("Button7")
+            Assert.Empty(app.Boxes)
+            Assert.Equal(save.Bytes(), File.ReadAllBytes(named))
+
+            save.Experience = 900
+            File.WriteAllBytes(named, save.Bytes())
+            app.Click("Button8")
+            Assert.Empty(app.Boxes)
+            Assert.Equal(save.Bytes(), TestSave.Unpack(named & ".dat"))
+        End Using
+    End Sub
+
+End Class
