@@ -90,7 +90,7 @@ Partial Public Class mitefc
                 ModuleZip.DecompressFile(gz_path_, NO大后缀)
                 My.Computer.FileSystem.RenameFile(gz_path_, "level.dat")
             Catch ex As Exception
-                MsgBox(ex)
+                MsgBox(ex.Message)
             End Try
 
             If Not EvdaLix Then
@@ -167,9 +167,9 @@ Partial Public Class mitefc
                 Next
             End If
         End If
-        ' This flag is overwritten on every call, so callers must read it straight after the call
-        ' that set it.
-        bln_EnNum = IsError
+        ' The flag is only ever raised here; ButtonT2_Click clears it before its first call, so one
+        ' bad level in any ticked box stops the run.
+        If IsError Then bln_EnNum = True
         Return CheckNum '将Hex(Num)返还
     End Function
 
@@ -264,7 +264,7 @@ Partial Public Class mitefc
                 '------第五（三）部，原级.gz改名为原级.dat------
                 My.Computer.FileSystem.RenameFile(gz_path_, TextBox1.Text & ".dat")
             Catch ex As Exception
-                MsgBox(ex)
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub

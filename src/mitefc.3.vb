@@ -18,7 +18,7 @@ Partial Public Class mitefc
             DecompressFile(input, path)
             My.Computer.FileSystem.RenameFile(input, "level.dat")
         Catch ex As Exception
-            MsgBox(ex, , "解密过程出错")
+            MsgBox(ex.Message, , "解密过程出错")
             Exit Sub
         End Try
         TextBoxInfo.AppendText(TimeOfDay & " 解密")
@@ -169,13 +169,13 @@ Partial Public Class mitefc
         promeX = 0
         z1 = i_X
         ' The value is 4 bytes big-endian. A leading 00 is shown as is, and a leading FF is shown
-        ' as "-" followed by FFFFFFFF minus the value (FFFFFFFB shows "-4"). For any other leading
+        ' as "-" followed by 100000000 minus the value (FFFFFFFB shows "-5"). For any other leading
         ' byte the label is left unchanged.
         If myHex(z1) = "00" Then
             LabelX.Text = CInt("&H" & myHex(z1) & myHex(z1 + 1) & myHex(z1 + 2) & myHex(z1 + 3))
 
         ElseIf myHex(z1) = "FF" Then
-            promeX = CLng("&HFFFFFFFF") - CLng("&H" & myHex(z1) & myHex(z1 + 1) & myHex(z1 + 2) & myHex(z1 + 3))
+            promeX = CLng("&H100000000") - CLng("&H" & myHex(z1) & myHex(z1 + 1) & myHex(z1 + 2) & myHex(z1 + 3))
             LabelX.Text = "-" & promeX
         End If
 
@@ -184,7 +184,7 @@ Partial Public Class mitefc
             LabelY.Text = CInt("&H" & myHex(z1) & myHex(z1 + 1) & myHex(z1 + 2) & myHex(z1 + 3))
 
         ElseIf myHex(z1) = "FF" Then
-            promeY = CLng("&HFFFFFFFF") - CLng("&H" & myHex(z1) & myHex(z1 + 1) & myHex(z1 + 2) & myHex(z1 + 3))
+            promeY = CLng("&H100000000") - CLng("&H" & myHex(z1) & myHex(z1 + 1) & myHex(z1 + 2) & myHex(z1 + 3))
             LabelY.Text = "-" & promeY
         End If
 
@@ -193,7 +193,7 @@ Partial Public Class mitefc
             LabelZ.Text = CInt("&H" & myHex(z1) & myHex(z1 + 1) & myHex(z1 + 2) & myHex(z1 + 3))
 
         ElseIf myHex(z1) = "FF" Then
-            promeZ = CLng("&HFFFFFFFF") - CLng("&H" & myHex(z1) & myHex(z1 + 1) & myHex(z1 + 2) & myHex(z1 + 3))
+            promeZ = CLng("&H100000000") - CLng("&H" & myHex(z1) & myHex(z1 + 1) & myHex(z1 + 2) & myHex(z1 + 3))
             LabelZ.Text = "-" & promeZ
         End If
 

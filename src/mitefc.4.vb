@@ -53,7 +53,7 @@ Partial Public Class mitefc
             Call ModuleZip.DecompressFile(pathGz, pathout)
             My.Computer.FileSystem.RenameFile(pathGz, "level.dat")
         Catch ex As Exception
-            MsgBox(ex, 0, "解密过程出错")
+            MsgBox(ex.Message, 0, "解密过程出错")
             Exit Sub
         End Try
 
@@ -196,9 +196,9 @@ Partial Public Class mitefc
         If myHex(hstr2) = "00" Then
             LabelX.Text = CType("&H" & myHex(hstr2) & myHex(hstr2 + 1) & myHex(hstr2 + 2) & myHex(hstr2 + 3), Integer)
         ElseIf myHex(hstr2) = "FF" Then
-            ' A leading FF marks a negative coordinate, shown as its distance from FFFFFFFF with a
+            ' A leading FF marks a negative coordinate, shown as its distance from 100000000 with a
             ' minus sign. A leading byte other than 00 or FF leaves the label as it was.
-            NowTime = &HFFFFFFFFL - CType("&H" & myHex(hstr2) & myHex(hstr2 + 1) & myHex(hstr2 + 2) & myHex(hstr2 + 3), Long)
+            NowTime = &H100000000L - CType("&H" & myHex(hstr2) & myHex(hstr2 + 1) & myHex(hstr2 + 2) & myHex(hstr2 + 3), Long)
             LabelX.Text = "-" & NowTime
         End If
 
@@ -211,7 +211,7 @@ Partial Public Class mitefc
         If myHex(hstr2) = "00" Then
             LabelY.Text = CType("&H" & myHex(hstr2) & myHex(hstr2 + 1) & myHex(hstr2 + 2) & myHex(hstr2 + 3), Integer)
         ElseIf myHex(hstr2) = "FF" Then
-            NowTime = &HFFFFFFFFL - CType("&H" & myHex(hstr2) & myHex(hstr2 + 1) & myHex(hstr2 + 2) & myHex(hstr2 + 3), Long)
+            NowTime = &H100000000L - CType("&H" & myHex(hstr2) & myHex(hstr2 + 1) & myHex(hstr2 + 2) & myHex(hstr2 + 3), Long)
             LabelY.Text = "-" & NowTime
         End If
 
@@ -224,7 +224,7 @@ Partial Public Class mitefc
         If myHex(hstr2) = "00" Then
             LabelZ.Text = CType("&H" & myHex(hstr2) & myHex(hstr2 + 1) & myHex(hstr2 + 2) & myHex(hstr2 + 3), Integer)
         ElseIf myHex(hstr2) = "FF" Then
-            NowTime = &HFFFFFFFFL - CType("&H" & myHex(hstr2) & myHex(hstr2 + 1) & myHex(hstr2 + 2) & myHex(hstr2 + 3), Long)
+            NowTime = &H100000000L - CType("&H" & myHex(hstr2) & myHex(hstr2 + 1) & myHex(hstr2 + 2) & myHex(hstr2 + 3), Long)
             LabelZ.Text = "-" & NowTime
         End If
 

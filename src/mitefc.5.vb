@@ -34,7 +34,7 @@ Partial Public Class mitefc
             DecompressFile(ls_gz, ls_folder)
             My.Computer.FileSystem.RenameFile(ls_gz, "level.dat")
         Catch ex As Exception
-            MsgBox(ex, , "解密过程出错")
+            MsgBox(ex.Message, , "解密过程出错")
             Exit Sub
         End Try
         TextBoxInfo.AppendText(TimeOfDay & " 解密")

@@ -36,7 +36,7 @@ Partial Public Class mitefc
             ModuleZip.DecompressFile(str1, thisfile)
             My.Computer.FileSystem.RenameFile(str1, "level.dat")
         Catch obj_err As Exception
-            MsgBox(obj_err, , "解密过程出错")
+            MsgBox(obj_err.Message, , "解密过程出错")
             Exit Sub
         End Try
         TextBoxInfo.AppendText(TimeOfDay & " 解密")

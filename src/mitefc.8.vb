@@ -46,7 +46,7 @@ Partial Public Class mitefc
             DecompressFile(FileGzipFrom, strBUFF_path)
             My.Computer.FileSystem.RenameFile(FileGzipFrom, "level.dat")
         Catch ex As Exception
-            MsgBox(ex, , "解密过程出错")
+            MsgBox(ex.Message, , "解密过程出错")
             Exit Sub   '结束代码
         End Try
 

@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Drives the main form as a player does: the form is made and shown as the program shows it,
-''' a button is clicked, and every MsgBox that the click opens is closed and kept as
-''' "title|text", so that error paths can be read without blocking.
+''' boxes are filled and a button is clicked, and every MsgBox that the click opens is closed and
+''' kept as "title|text", so that error paths can be read without blocking.
 ''' </summary>
 Public Class FormDriver
     Implements IDisposable
@@ -20,15 +20,22 @@ Public Class FormDriver
         Return DirectCast(Form.Controls.Find(name, True).Single(), T)
     End Function
 
-    Public Sub Tick(ParamArray names As String())
+    Public Function Tick(ParamArray names As String()) As FormDriver
         For Each name In names
             Find(Of CheckBox)(name).Checked = True
         Next
-    End Sub
+        Return Me
+    End Function
 
-    Public Sub Type(name As String, text As String)
+    Public Function Type(name As String, text As String) As FormDriver
         Find(Of TextBox)(name).Text = text
-    End Sub
+        Return Me
+    End Function
+
+    Public Function Choose(name As String, index As Integer) As FormDriver
+        Find(Of ComboBox)(name).SelectedIndex = index
+        Return Me
+    End Function
 
     Public Sub SelectTab(tab As Integer)
         Find(Of TabControl)("TabControl1").SelectedIndex = tab
@@ -42,7 +49,12 @@ Public Class FormDriver
         Click("ButtonXiuGai")
     End Sub
 
+    ''' <summary>
+    ''' Clicks the button. Backups are named to the second, so those of earlier clicks go first,
+    ''' and the one a job takes is the only one in 【备份】 afterwards.
+    ''' </summary>
     Public Sub Click(name As String)
+        If Directory.Exists(TestSave.Backups) Then Directory.Delete(TestSave.Backups, True)
         Boxes.Clear()
         Closer.Start()
         Find(Of Button)(name).PerformClick()
@@ -63,6 +75,20 @@ Public Class FormDriver
             Boxes.Add(shown.Text & "|" & CStr(text.GetValue(shown)))
             shown.Close()
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Puts the save (the test save where none is given) as level.dat, presses as press says on a
+    ''' new form, and checks that one MsgBox ending in expected came and level.dat is as it was.
+    ''' </summary>
+    Public Shared Sub Refuses(expected As String, press As Action(Of FormDriver), Optional save As TestSave = Nothing)
+        Call If(save, New TestSave()).Write()
+        Dim before = File.ReadAllBytes(TestSave.LevelDat)
+        Using app As New FormDriver()
+            press(app)
+            Assert.EndsWith(expected, app.Box)
+        End Using
+        Assert.Equal(before, File.ReadAllBytes(TestSave.LevelDat))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -20,4 +20,20 @@ Public Class ReadTests
         Assert.Equal(New TestSave().Bytes(), TestSave.Read())
     End Sub
 
+    <Fact>
+    Public Sub NegativeSpawnShowsItsOwnValueOnTheReadAndBasicTabs()
+        Call New TestSave With {.Spawn = {-1, 64, -5}}.Write()
+        Using app As New FormDriver()
+            Dim spawn = Function() {"LabelX", "LabelY", "LabelZ"}.Select(Function(name) app.Find(Of Label)(name).Text).ToArray()
+            app.Run(0)
+            Assert.Equal({"-1", "64", "-5"}, spawn())
+            For Each label In {"LabelX", "LabelY", "LabelZ"}
+                app.Find(Of Label)(label).Text = ""
+            Next
+            app.Run(1)
+            Assert.Empty(app.Boxes)
+            Assert.Equal({"-1", "64", "-5"}, spawn())
+        End Using
+    End Sub
+
 End Class

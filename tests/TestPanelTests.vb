@@ -49,4 +49,18 @@ Public Class TestPanelTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DecryptingASaveThatIsNotGzipShowsWhy()
+        For Each press In {({"Button1", "level.dat"}), ({"Button7", "200.dat"})}
+            Dim save As New TestSave()
+            save.Write()
+            File.Delete(TestSave.LevelDat)
+            File.WriteAllBytes(Path.Combine(TestSave.Folder, press(1)), save.Bytes())
+            Using app = PanelDriver()
+                app.Click(press(0))
+                Assert.Single(app.Boxes, Function(box) box.Contains("|") AndAlso Not box.Contains("ArgumentException"))
+            End Using
+        Next
+    End Sub
+
 End Class

@@ -59,13 +59,18 @@ Public Class TestSave
     ''' <summary>An item compound's payload, as a player's inventory holds it.</summary>
     Public Shared Function Item(slot As Byte, id As Short, damage As Integer, Optional subtype As Short = 0,
                                 Optional count As Byte = 1, Optional tags As Byte()() = Nothing) As Byte()
-        Return Concat(IntTag("damage", damage), ShortTag("subtype", subtype), ByteTag("Slot", slot), ShortTag("id", id),
-                      ByteTag("Count", count), Concat(If(tags, {})), {0})
+        Return CompoundPayload(IntTag("damage", damage), ShortTag("subtype", subtype), ByteTag("Slot", slot), ShortTag("id", id),
+                               ByteTag("Count", count), Concat(If(tags, {})))
     End Function
 
     ''' <summary>An effect compound's payload, in the form the program writes it.</summary>
     Public Shared Function Effect(id As Byte, amplifier As Byte) As Byte()
-        Return Concat(ByteTag("Ambient", 0), IntTag("Duration", Integer.MaxValue), ByteTag("Id", id), ByteTag("Amplifier", amplifier), {0})
+        Return CompoundPayload(ByteTag("Ambient", 0), IntTag("Duration", Integer.MaxValue), ByteTag("Id", id), ByteTag("Amplifier", amplifier))
+    End Function
+
+    ''' <summary>The tags of a compound and its end, as a list holds its compounds.</summary>
+    Public Shared Function CompoundPayload(ParamArray tags As Byte()()) As Byte()
+        Return Concat(Concat(tags), {0})
     End Function
 
     Public Shared Function Tag(type As Byte, name As String, payload As Byte()) As Byte()
@@ -90,7 +95,7 @@ Public Class TestSave
     End Function
 
     Public Shared Function CompoundTag(name As String, ParamArray tags As Byte()()) As Byte()
-        Return Tag(10, name, Concat(Concat(tags), {0}))
+        Return Tag(10, name, CompoundPayload(tags))
     End Function
 
     Private Shared Function BigEndian(value As Byte()) As Byte()
@@ -107,7 +112,7 @@ Public Class TestSave
     ''' this save there, gzip-packed, as level.dat.
     ''' </summary>
     Public Sub Write()
-        For Each name In {"level", "level.gz", "level.dat", "200", "200.dat", "decom.bat", "com.bat"}
+        For Each name In {"level", "level.gz", "level.dat", "200", "200.gz", "200.dat", "decom.bat", "com.bat"}
             File.Delete(Path.Combine(Folder, name))
         Next
         If Directory.Exists(Backups) Then Directory.Delete(Backups, True)
