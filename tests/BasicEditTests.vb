@@ -26,7 +26,7 @@ Public Class BasicEditTests
     End Sub
 
     <Fact>
-    Public Sub NegativeLevelIsWrittenAsTwentyExperienceALevelBelowFFFF0000()
+    Public Sub ExperienceLevelMinusOneIsWrittenAsFFFFFFEC()
         Dim save As New TestSave()
         save.Write()
         Using app As New FormDriver()

@@ -13,8 +13,7 @@ Public Class EffectsTests
             save.Effects.AddRange({TestSave.Effect(1, 1), TestSave.Effect(19, 0)})
             Assert.Equal(save.Bytes(), TestSave.Read())
 
-            app.Form.strBUTTONClick = Nothing
-            app.Click("ButtonBUFFClear")
+            app.ClearEffects()
             Assert.Empty(app.Boxes)
         End Using
         Assert.Equal(before, TestSave.Read())
@@ -31,12 +30,7 @@ Public Class EffectsTests
 
     <Fact>
     Public Sub ClearNeedsASaveWithEffects()
-        FormDriver.Refuses("中断修改|这个存档根本没有BUFF", Sub(app) ClearEffects(app))
-    End Sub
-
-    Private Shared Sub ClearEffects(app As FormDriver)
-        app.SelectTab(3)
-        app.Click("ButtonBUFFClear")
+        FormDriver.Refuses("中断修改|这个存档根本没有BUFF", Sub(app) app.ClearEffects())
     End Sub
 
 End Class

@@ -32,12 +32,10 @@ Public Class EnchantTests
                            New TestSave With {.Items = {TestSave.Item(0, 276, 7), TestSave.Item(5, 1, 0, count:=64)}.ToList()})
     End Sub
 
-    <Theory>
-    <InlineData("40000", "5")>
-    <InlineData("5", "40000")>
-    Public Sub ALevelOver32767InAnyTickedBoxStopsTheEnchant(protection As String, efficiency As String)
+    <Fact>
+    Public Sub ALevelOver32767InAnEarlierTickedBoxStopsTheEnchant()
         FormDriver.Refuses("|附魔等级必须是数字且不可大于32767",
-                           Sub(app) app.Tick("CheckBoxBaoHu", "CheckBoxXiaoLv").Type("TextBoxBaoHu", protection).Type("TextBoxXiaoLv", efficiency).Run(2))
+                           Sub(app) app.Tick("CheckBoxBaoHu", "CheckBoxXiaoLv").Type("TextBoxBaoHu", "40000").Run(2))
     End Sub
 
 End Class

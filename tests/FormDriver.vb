@@ -49,6 +49,13 @@ Public Class FormDriver
         Click("ButtonXiuGai")
     End Sub
 
+    ''' <summary>Clicks 清除 on the effects tab, with no stamp left from an earlier click.</summary>
+    Public Sub ClearEffects()
+        SelectTab(3)
+        Form.strBUTTONClick = Nothing
+        Click("ButtonBUFFClear")
+    End Sub
+
     ''' <summary>
     ''' Clicks the button. Backups are named to the second, so those of earlier clicks go first,
     ''' and the one a job takes is the only one in 【备份】 afterwards.

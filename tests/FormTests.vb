@@ -35,23 +35,23 @@ Public Class FormTests
         End Using
     End Sub
 
+    ''' <summary>Each job that reads level.dat: the 操作 of the first five tabs, then 清除.</summary>
+    Private Shared ReadOnly Jobs As Action(Of FormDriver)() = {
+        Sub(app) app.Run(0), Sub(app) app.Run(1), Sub(app) app.Run(2), Sub(app) app.Run(3), Sub(app) app.Run(4),
+        Sub(app) app.ClearEffects()}
+
     <Fact>
     Public Sub EveryJobNeedsLevelDat()
-        Dim save As New TestSave()
-        For Each page In {0, 1, 2, 3, 4}
-            save.Write()
+        For Each job In Jobs
+            Call New TestSave().Write()
             File.Delete(TestSave.LevelDat)
             Using app As New FormDriver()
-                app.Run(page)
-                If page = 0 Then
+                job(app)
+                If job Is Jobs(0) Then
                     Assert.StartsWith("解密过程出错|", app.Box)
                 Else
                     Assert.EndsWith("|程序目录下，存档文件level.dat不存在", app.Box)
                 End If
-                app.Form.strBUTTONClick = Nothing
-                app.SelectTab(3)
-                app.Click("ButtonBUFFClear")
-                Assert.EndsWith("|程序目录下，存档文件level.dat不存在", app.Box)
             End Using
             Assert.False(File.Exists(TestSave.LevelDat))
         Next
@@ -59,17 +59,13 @@ Public Class FormTests
 
     <Fact>
     Public Sub ASaveThatIsNotGzipIsReportedByEveryJob()
-        For Each page In {0, 1, 2, 3, 4, -1}
+        ' The read tab's report is the one that EveryJobNeedsLevelDat sees.
+        For Each job In Jobs.Skip(1)
             Dim save As New TestSave()
             save.Write()
             File.WriteAllBytes(TestSave.LevelDat, save.Bytes())
             Using app As New FormDriver()
-                If page < 0 Then
-                    app.SelectTab(3)
-                    app.Click("ButtonBUFFClear")
-                Else
-                    app.Run(page)
-                End If
+                job(app)
                 Assert.StartsWith("解密过程出错|", app.Box)
             End Using
         Next

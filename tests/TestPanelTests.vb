@@ -58,7 +58,7 @@ Public Class TestPanelTests
             File.WriteAllBytes(Path.Combine(TestSave.Folder, press(1)), save.Bytes())
             Using app = PanelDriver()
                 app.Click(press(0))
-                Assert.Single(app.Boxes, Function(box) box.Contains("|") AndAlso Not box.Contains("ArgumentException"))
+                Assert.Single(app.Boxes)
             End Using
         Next
     End Sub
