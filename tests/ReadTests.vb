@@ -1,3 +1,4 @@
+''' <summary>The tab 信息读取 and its 读取, and the spawn point that the basic tab shows too.</summary>
 Public Class ReadTests
 
     <Fact>
@@ -24,11 +25,12 @@ Public Class ReadTests
     Public Sub NegativeSpawnShowsItsOwnValueOnTheReadAndBasicTabs()
         Call New TestSave With {.Spawn = {-1, 64, -5}}.Write()
         Using app As New FormDriver()
-            Dim spawn = Function() {"LabelX", "LabelY", "LabelZ"}.Select(Function(name) app.Find(Of Label)(name).Text).ToArray()
+            Dim labels = {"LabelX", "LabelY", "LabelZ"}.Select(Function(name) app.Find(Of Label)(name)).ToArray()
+            Dim spawn = Function() labels.Select(Function(label) label.Text).ToArray()
             app.Run(0)
             Assert.Equal({"-1", "64", "-5"}, spawn())
-            For Each label In {"LabelX", "LabelY", "LabelZ"}
-                app.Find(Of Label)(label).Text = ""
+            For Each label In labels
+                label.Text = ""
             Next
             app.Run(1)
             Assert.Empty(app.Boxes)
