@@ -12,7 +12,7 @@ Module ModuleBat
                 SetAttr(datname, vbNormal)
                 My.Computer.FileSystem.DeleteFile(datname)
             Catch ex As Exception
-                MsgBox(ex)
+                MsgBox(ex.Message)
             End Try
         End If
 
@@ -62,7 +62,7 @@ Module ModuleBat
                 SetAttr(datname, vbNormal)
                 My.Computer.FileSystem.DeleteFile(datname)
             Catch ex As Exception
-                MsgBox(ex)
+                MsgBox(ex.Message)
             End Try
         End If
 

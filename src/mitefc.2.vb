@@ -70,10 +70,9 @@ Partial Public Class mitefc
             dfe = strDateTime & "_level.dat"
             Dim strBak As String
             strBak = Application.StartupPath & "\【备份】\" & dfe
-            ' Two backups taken within the same second get the same name, and CopyFile without
-            ' overwrite then throws; this copy sits outside the Try, so that error is not caught
-            ' below.
-            My.Computer.FileSystem.CopyFile(strDate, strBak)
+            ' Two backups taken within the same second get the same name; the later one replaces
+            ' the earlier, as this button only unpacks and leaves level.dat as it was.
+            My.Computer.FileSystem.CopyFile(strDate, strBak, True)
             Try
                 Dim NO大后缀 As String
                 Dim dat_path_ As String
@@ -81,15 +80,15 @@ Partial Public Class mitefc
                 NO大后缀 = Application.StartupPath & "\level"
                 dat_path_ = Application.StartupPath & "\level.dat"
                 gz_path_ = Application.StartupPath & "\level.gz"
-                ' The file is renamed to .gz only for DecompressFile and renamed back afterwards.
-                ' If decompression throws, the rename back is skipped and only level.gz stays on
-                ' disk until it is renamed by hand.
+                ' The file is renamed to .gz only for DecompressFile and renamed back afterwards,
+                ' or in the Catch below if decompression throws.
                 My.Computer.FileSystem.RenameFile(dat_path_, "level.gz")
                 ' The unpacked data goes to "level" with no extension. Button4_Click packs that
                 ' same file back.
                 ModuleZip.DecompressFile(gz_path_, NO大后缀)
                 My.Computer.FileSystem.RenameFile(gz_path_, "level.dat")
             Catch ex As Exception
+                If Not File.Exists(strDate) Then My.Computer.FileSystem.RenameFile(Application.StartupPath & "\level.gz", "level.dat")
                 MsgBox(ex.Message)
             End Try
 
@@ -109,15 +108,15 @@ Partial Public Class mitefc
                 Exit Sub
             End If
             gz_path_ = Application.StartupPath & "\level.gz"
+            ' The old level.dat is deleted only once the packed file is written, so a failed
+            ' CompressFile leaves it in place.
+            ModuleZip.CompressFile(NO大后缀, gz_path_)
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\level.dat") Then
-                ' Once this delete runs, a failed CompressFile leaves no level.dat. The
-                ' timestamped copy in 【备份】 is then the only saved state.
                 My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\level.dat")
             End If
-            ModuleZip.CompressFile(NO大后缀, gz_path_)
             My.Computer.FileSystem.RenameFile(gz_path_, "level.dat")
         Catch ex As Exception
-            MsgBox(ex)
+            MsgBox(ex.Message)
         End Try
         If Not EvdaLix Then
             RunBatCe()
@@ -156,9 +155,8 @@ Partial Public Class mitefc
             CheckNum = "0000"
         Else
             Dim lng As Long
-            ' CInt throws for values outside the Integer range before the 32767 check runs. Inside
-            ' that range, an out-of-range value still returns its hex and only raises the flag.
-            lng = Math.Abs(CInt(Num))
+            ' An out-of-range value still returns its hex and only raises the flag.
+            lng = Math.Abs(CLng(Num))
             If lng > 32767 Then IsError = True
             CheckNum = Hex(CLng(Num))
             If Len(CheckNum) < 4 Then
@@ -249,7 +247,7 @@ Partial Public Class mitefc
             dfe = strDateTime & "_" & TextBox1.Text & ".dat"
             Dim strBak As String
             strBak = Application.StartupPath & "\【备份】\" & dfe
-            My.Computer.FileSystem.CopyFile(strDate, strBak)
+            My.Computer.FileSystem.CopyFile(strDate, strBak, True)
             '------第三（二）步，原级.dat改名为原级.gz------
             Try
                 Dim NO大后缀 As String
@@ -264,6 +262,7 @@ Partial Public Class mitefc
                 '------第五（三）部，原级.gz改名为原级.dat------
                 My.Computer.FileSystem.RenameFile(gz_path_, TextBox1.Text & ".dat")
             Catch ex As Exception
+                If Not File.Exists(strDate) Then My.Computer.FileSystem.RenameFile(Application.StartupPath & "\" & TextBox1.Text & ".gz", TextBox1.Text & ".dat")
                 MsgBox(ex.Message)
             End Try
         End If
@@ -281,13 +280,13 @@ Partial Public Class mitefc
                 Exit Sub
             End If
             gz_path_ = Application.StartupPath & "\" & TextBox1.Text & ".gz"
+            ModuleZip.CompressFile(NO大后缀, gz_path_)
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\" & TextBox1.Text & ".dat") Then
                 My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\" & TextBox1.Text & ".dat")
             End If
-            ModuleZip.CompressFile(NO大后缀, gz_path_)
             My.Computer.FileSystem.RenameFile(gz_path_, TextBox1.Text & ".dat")
         Catch ex As Exception
-            MsgBox(ex)
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -11,13 +11,14 @@ Partial Public Class mitefc
         Dim path0 = Application.StartupPath & "\level.dat"
         Dim input = Application.StartupPath & "\level.gz"
         Try
-            ' The save is renamed to .gz for DecompressFile and renamed back after. The unpacked
-            ' copy goes to "level" with no extension. On any failure the handler stops, and a
-            ' failure after this rename leaves the save named level.gz.
+            ' The save is renamed to .gz for DecompressFile and renamed back after, or in the
+            ' Catch if decompression throws. The unpacked copy goes to "level" with no extension.
+            ' On any failure the handler stops.
             My.Computer.FileSystem.RenameFile(path0, "level.gz")
             DecompressFile(input, path)
             My.Computer.FileSystem.RenameFile(input, "level.dat")
         Catch ex As Exception
+            If My.Computer.FileSystem.FileExists(input) And Not My.Computer.FileSystem.FileExists(path0) Then My.Computer.FileSystem.RenameFile(input, "level.dat")
             MsgBox(ex.Message, , "解密过程出错")
             Exit Sub
         End Try
@@ -57,11 +58,11 @@ Partial Public Class mitefc
             f = f & myHex(i_Day + k)
         Next
         Dim DataNowID, Day, Hour As Long
-        DataNowID = Convert.ToInt64(CInt("&H" & f)) '天数编号
-        ' The +6000 offset makes counter 0 read as day 1, hour 6. Counter 18000 gives 24000/1000 =
+        DataNowID = Convert.ToInt64(CLng("&H" & f)) '天数编号
+        ' The +6000 offset makes counter 0 read as day 1, hour 6. Counter 18000 gives 24000\1000 =
         ' 24, so day 24\24+1 = 2 and hour 24 Mod 24 = 0.
-        Day = (DataNowID + 6000) / 1000 \ 24 + 1
-        Hour = (DataNowID + 6000) / 1000 Mod 24
+        Day = (DataNowID + 6000) \ 1000 \ 24 + 1
+        Hour = (DataNowID + 6000) \ 1000 Mod 24
         LabelDay.Text = Day
         LabelHour.Text = Hour
 

@@ -34,7 +34,7 @@ Partial Public Class mitefc
 
         ' The backup is taken before anything is changed, and its name carries the time to the
         ' second.
-        My.Computer.FileSystem.CopyFile(PathTest, bakPath)
+        My.Computer.FileSystem.CopyFile(PathTest, bakPath, True)
 
 
         Dim pathout As String
@@ -47,12 +47,14 @@ Partial Public Class mitefc
         pathGz = Application.StartupPath & "\level.gz"
 
         Try
-            ' The file is renamed to .gz for decompression and renamed back at once, so level.dat
-            ' is in place again before any later check can exit.
+            ' The file is renamed to .gz for decompression and renamed back at once (in the Catch
+            ' if decompression throws), so level.dat is in place again before any later check can
+            ' exit.
             My.Computer.FileSystem.RenameFile(pathDat, "level.gz")
             Call ModuleZip.DecompressFile(pathGz, pathout)
             My.Computer.FileSystem.RenameFile(pathGz, "level.dat")
         Catch ex As Exception
+            If File.Exists(pathDat) = False Then My.Computer.FileSystem.RenameFile(pathGz, "level.dat")
             MsgBox(ex.Message, 0, "解密过程出错")
             Exit Sub
         End Try
@@ -101,12 +103,11 @@ Partial Public Class mitefc
             vS = vS & myHex(i_Day + M)
         Next M
 
-        NowTime = CType("&H" & vS, Int32)
+        NowTime = CType("&H" & vS, Long)
         ' The stored tick count is offset by 6000 and counts 1000 per hour, so 47000 ticks gives
-        ' 53 hours, which is day 3, hour 5. Ticks that are not a multiple of 1000 are rounded when
-        ' the Double result is turned into a Long.
-        NowDay = ((NowTime + 6000) / 1000) \ 24 + 1
-        NowHour = ((NowTime + 6000) / 1000) Mod 24
+        ' 53 hours, which is day 3, hour 5. Ticks past a whole hour are dropped.
+        NowDay = ((NowTime + 6000) \ 1000) \ 24 + 1
+        NowHour = ((NowTime + 6000) \ 1000) Mod 24
 
         LabelDay.Text = NowDay
         LabelHour.Text = NowHour
@@ -544,19 +545,18 @@ Partial Public Class mitefc
                 Exit Sub
             End If
 
-            If My.Computer.FileSystem.FileExists(Application.StartupPath & "\level.dat") = True Then
-                ' RenameFile throws if the target name exists, so the old level.dat must go first.
-                ' From here until the rename, the timestamped backup is the only copy of the
-                ' packed file.
-                My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\level.dat")
-            End If
-
             '正式压缩
             Call CompressFile(pathout, pathGz)
+
+            If My.Computer.FileSystem.FileExists(Application.StartupPath & "\level.dat") = True Then
+                ' RenameFile throws if the target name exists, so the old level.dat must go first.
+                ' It goes only once the packed file is written, so a failed compression leaves it.
+                My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\level.dat")
+            End If
             My.Computer.FileSystem.RenameFile(pathGz, "level.dat")
 
         Catch ex As Exception
-            MsgBox(ex)
+            MsgBox(ex.Message)
         End Try
 
         '加密结束------------------------

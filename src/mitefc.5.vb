@@ -25,7 +25,7 @@ Partial Public Class mitefc
         End If
         ls_ToName2 = dtmNow2 & "_level.dat"
         f3 = Application.StartupPath & "\" & "【备份】\" & ls_ToName2
-        My.Computer.FileSystem.CopyFile(F1, f3)
+        My.Computer.FileSystem.CopyFile(F1, f3, True)
         ls_folder = Application.StartupPath & "\" & "level"
         F2 = Application.StartupPath & "\" & "level.dat"
         ls_gz = Application.StartupPath & "\" & "level.gz"
@@ -34,6 +34,7 @@ Partial Public Class mitefc
             DecompressFile(ls_gz, ls_folder)
             My.Computer.FileSystem.RenameFile(ls_gz, "level.dat")
         Catch ex As Exception
+            If Not IO.File.Exists(F2) Then My.Computer.FileSystem.RenameFile(ls_gz, "level.dat")
             MsgBox(ex.Message, , "解密过程出错")
             Exit Sub
         End Try
@@ -514,7 +515,7 @@ Partial Public Class mitefc
         '品质
         Select Case ComboBoxQuality.SelectedIndex
             Case 0
-                performList(UBound(performList) - 3) = "01" '凡
+                performList(UBound(performList) - 3) = "00" '凡
             Case 1
                 performList(UBound(performList) - 3) = "01" '优良
             Case 2
@@ -622,13 +623,13 @@ Partial Public Class mitefc
                 MsgBox("程序目录未发现level临时文件", , "诡异的文件消失")
                 Exit Sub
             End If
+            CompressFile(ls_folder, ls_gz)
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\" & "level.dat") Then
                 My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\" & "level.dat")
             End If
-            CompressFile(ls_folder, ls_gz)
             My.Computer.FileSystem.RenameFile(ls_gz, "level.dat")
         Catch ex As Exception
-            MsgBox(ex)
+            MsgBox(ex.Message)
         End Try
         TextBoxInfo.AppendText(TimeOfDay & " 完成")
         Dim E3 As Date = Now()

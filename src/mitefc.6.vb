@@ -18,9 +18,10 @@ Partial Public Class mitefc
         filebak = timenow & "_level.dat"
         Dim fileto As String
         fileto = Application.StartupPath + "\【备份】\" + filebak
-        ' Backup names are unique only to the second. CopyFile does not overwrite, so a second run
-        ' within the same second throws here.
-        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\" + "level.dat", fileto)
+        ' Backup names are unique only to the second. A second run within the same second replaces
+        ' the backup; ButtonXiuGai_Click lets one through only after a run that left level.dat as
+        ' it was.
+        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\" + "level.dat", fileto, True)
 
         Dim thisfile As String, th As String, str1 As String, lng As Long, e1 As Long
         Dim pos As Long
@@ -30,12 +31,14 @@ Partial Public Class mitefc
         str1 = Application.StartupPath + "\" + "level.gz"
         Dim Compressed As String, Decompressed As String, myPath As String
         Try
-            ' level.dat is renamed to level.gz for decompression, then renamed back. After this
-            ' block, level.dat still holds the compressed original.
+            ' level.dat is renamed to level.gz for decompression, then renamed back (in the Catch
+            ' if decompression throws). After this block, level.dat still holds the compressed
+            ' original.
             My.Computer.FileSystem.RenameFile(s2, "level.gz")
             ModuleZip.DecompressFile(str1, thisfile)
             My.Computer.FileSystem.RenameFile(str1, "level.dat")
         Catch obj_err As Exception
+            If Not System.IO.File.Exists(s2) Then My.Computer.FileSystem.RenameFile(str1, "level.dat")
             MsgBox(obj_err.Message, , "解密过程出错")
             Exit Sub
         End Try
@@ -260,13 +263,13 @@ Partial Public Class mitefc
                 MsgBox("程序目录未发现level临时文件", , "诡异的文件消失")
                 Exit Sub
             End If
-            ' The old level.dat is deleted because RenameFile fails when the target name already
-            ' exists.
-            If My.Computer.FileSystem.FileExists(Application.StartupPath + "\" + "level.dat") Then My.Computer.FileSystem.DeleteFile(Application.StartupPath + "\" + "level.dat") '删除已经加密的存档（如果存在）
             ModuleZip.CompressFile(thisfile, str1)
+            ' The old level.dat is deleted because RenameFile fails when the target name already
+            ' exists, and only once the packed file is written.
+            If My.Computer.FileSystem.FileExists(Application.StartupPath + "\" + "level.dat") Then My.Computer.FileSystem.DeleteFile(Application.StartupPath + "\" + "level.dat") '删除已经加密的存档（如果存在）
             My.Computer.FileSystem.RenameFile(str1, "level.dat")
         Catch obj_err As Exception
-            MsgBox(obj_err)
+            MsgBox(obj_err.Message)
         End Try
 
         TextBoxInfo.AppendText(TimeOfDay & " 完成")

@@ -42,7 +42,7 @@ Partial Public Class mitefc
 
         FilePath_backups = str_NowTiem & "_level.dat"
         FilePath_cached = Application.StartupPath & "\" & "【备份】\" & FilePath_backups
-        My.Computer.FileSystem.CopyFile(FilePath_LevelDat, FilePath_cached)
+        My.Computer.FileSystem.CopyFile(FilePath_LevelDat, FilePath_cached, True)
 
         FilePath_levelStr = Application.StartupPath & "\level"
         '6 解密
@@ -52,11 +52,13 @@ Partial Public Class mitefc
         '解压
         Try
             ' DecompressFile is given the .gz path, so the save is renamed first. It is renamed
-            ' back straight after, so level.dat exists again even if a later step exits.
+            ' back straight after (in the Catch if decompression throws), so level.dat exists
+            ' again even if a later step exits.
             My.Computer.FileSystem.RenameFile(FilePath_LevelDat, "level.gz")
             ModuleZip.DecompressFile(Fpath_config_gz, FilePath_levelStr)
             My.Computer.FileSystem.RenameFile(Fpath_config_gz, "level.dat")
         Catch ex As Exception
+            If Not System.IO.File.Exists(FilePath_LevelDat) Then My.Computer.FileSystem.RenameFile(Fpath_config_gz, "level.dat")
             MsgBox(ex.Message, , "解密过程出错")
             Exit Sub
         End Try
@@ -179,7 +181,7 @@ Partial Public Class mitefc
                 End If
                 myValue = Math.Abs(CInt(TextBoxSubType.Text))
                 TextBoxSubType.Text = myValue
-                If myValue < 255 Then
+                If myValue < 256 Then
                     str_Hex = Hex(myValue)
                     If Len(str_Hex) = 1 Then str_Hex = "0" & str_Hex
                     myData(i_SubType - 1) = Convert.ToByte("00", 16)
@@ -200,7 +202,7 @@ Partial Public Class mitefc
                 End If
                 myValue = Math.Abs(CInt(TextBoxSubType.Text))
                 TextBoxSubType.Text = myValue
-                If myValue < 8000 Then
+                If myValue < 256 Then
                     str_Hex = Hex(myValue)
                     If Len(str_Hex) = 1 Then str_Hex = "0" & str_Hex
                     myData(i_SubType - 1) = Convert.ToByte("00", 16)
@@ -251,13 +253,13 @@ Partial Public Class mitefc
                 Exit Sub
             End If
 
-            ' RenameFile fails if the target exists, so the old level.dat is removed before
-            ' level.gz is renamed to it.
+            ModuleZip.CompressFile(FilePath_levelStr, Fpath_config_gz)
+
+            ' RenameFile fails if the target exists, so the old level.dat is removed, once the
+            ' packed file is written, before level.gz is renamed to it.
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\" & "level.dat") Then
                 My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\level.dat")
             End If
-
-            ModuleZip.CompressFile(FilePath_levelStr, Fpath_config_gz)
             My.Computer.FileSystem.RenameFile(Fpath_config_gz, "level.dat")
         Catch ex As Exception
             MsgBox(ex.Message)

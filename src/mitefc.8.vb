@@ -11,8 +11,7 @@ Partial Public Class mitefc
         Dim str保存时间 As String
         str保存时间 = Format(DateTime.Now, "yyyy_MM_dd_HH_mm_ss")
         ' strBUTTONClick is stamped at the end of the previous run, to the second. A repeat click
-        ' in that same second is refused. The backup name below uses the same stamp, so this also
-        ' keeps two runs from producing the same backup file name.
+        ' in that same second is refused.
         If strBUTTONClick = str保存时间 Then
             MsgBox("你按的太快啦！o(╥﹏╥)o")
             Exit Sub
@@ -31,8 +30,9 @@ Partial Public Class mitefc
         '生成时间+level.dat，保存在当前程序目录下【备份】文件夹内
         Dim strBEFNAME As String = str保存时间 + "_level.dat"
         Dim strLdatBack As String = Application.StartupPath + "\【备份】\" + strBEFNAME
-        ' CopyFile without an overwrite flag throws if a backup with this name already exists.
-        My.Computer.FileSystem.CopyFile(strFILE, strLdatBack)
+        ' A backup with this name is replaced; only a run that left level.dat as it was leaves no
+        ' stamp to refuse a second click in the same second.
+        My.Computer.FileSystem.CopyFile(strFILE, strLdatBack, True)
         Dim strBUFF_path As String = Application.StartupPath + "\level"
 
         '修改完成后打包成level.gz，文件名改为level.dat即可进入游戏
@@ -41,11 +41,12 @@ Partial Public Class mitefc
         Dim FileGzipFrom As String = Application.StartupPath + "\level.gz"
         Try
             ' The save is renamed to .gz for decompression and renamed back afterwards. If
-            ' DecompressFile throws, the save stays named level.gz, and the run stops here.
+            ' DecompressFile throws, the Catch renames it back, and the run stops here.
             My.Computer.FileSystem.RenameFile(strDeda, "level.gz")
             DecompressFile(FileGzipFrom, strBUFF_path)
             My.Computer.FileSystem.RenameFile(FileGzipFrom, "level.dat")
         Catch ex As Exception
+            If File.Exists(strDeda) = False Then My.Computer.FileSystem.RenameFile(FileGzipFrom, "level.dat")
             MsgBox(ex.Message, , "解密过程出错")
             Exit Sub   '结束代码
         End Try
@@ -98,8 +99,8 @@ Partial Public Class mitefc
             End If
         Next
         ' Example: a marker at 100 gives lngA 109. If lngC is 112, nothing lies between lngA+3 and
-        ' lngC, so there are no effects to remove.
-        If lngA + 3 = lngC Then '如果没有BUFF，则中断代码
+        ' lngC, so there are no effects to remove. A save lacking either marker is left alone too.
+        If lngA = 0 Or lngA + 3 >= lngC Then '如果没有BUFF，则中断代码
             Debug.Print("这个存档没有BUFF")
             MsgBox("这个存档根本没有BUFF", 0, "中断修改")
             TextBoxInfo.AppendText(TimeOfDay + " " + "中断無BUFF")
@@ -146,15 +147,15 @@ Partial Public Class mitefc
                 Exit Sub
             End If
 
+            CompressFile(Filezip, FileGzipTo)
             ' The old save is removed so the compressed file can be renamed to level.dat. After
             ' this point, the dated backup is the only other copy.
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\level.dat") Then
                 My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\level.dat")
             End If
-            CompressFile(Filezip, FileGzipTo)
             My.Computer.FileSystem.RenameFile(FileGzipTo, "level.dat")
         Catch ex As Exception
-            MsgBox(ex)
+            MsgBox(ex.Message)
         End Try
 
         TextBoxInfo.AppendText(TimeOfDay + " " + "完成")
@@ -280,9 +281,9 @@ Partial Public Class mitefc
                 Dim i As Integer
                 Dim lngLevel As Long '储存级别经验的变量
                 If lngNew > 0 Then   '如果大于0，则执行以下代码
-                    ' 200990 is the threshold at i=199. Inputs at or above it are shown directly
+                    ' 203000 is the threshold at i=200. Inputs at or above it are shown directly
                     ' as level 200.
-                    If lngNew < 200990 Then
+                    If lngNew < 203000 Then
                         For i = 0 To 200
                             ' Level i needs 5i²+15i experience, and the first threshold above the
                             ' input gives level i-1. Example: 100 fails against 140 at i=4, so the

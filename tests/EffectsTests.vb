@@ -31,6 +31,8 @@ Public Class EffectsTests
     <Fact>
     Public Sub ClearNeedsASaveWithEffects()
         FormDriver.Refuses("中断修改|这个存档根本没有BUFF", Sub(app) app.ClearEffects())
+        ' A save without the tag that follows the Player's effects is left as it is.
+        FormDriver.Refuses("中断修改|这个存档根本没有BUFF", Sub(app) app.ClearEffects(), New TestSave With {.Notifier = "notifier"})
     End Sub
 
 End Class

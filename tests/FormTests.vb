@@ -58,9 +58,8 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub ASaveThatIsNotGzipIsReportedByEveryJob()
-        ' The read tab's report is the one that EveryJobNeedsLevelDat sees.
-        For Each job In Jobs.Skip(1)
+    Public Sub ASaveThatIsNotGzipIsReportedByEveryJobAndKeepsItsName()
+        For Each job In Jobs
             Dim save As New TestSave()
             save.Write()
             File.WriteAllBytes(TestSave.LevelDat, save.Bytes())
@@ -68,6 +67,7 @@ Public Class FormTests
                 job(app)
                 Assert.StartsWith("解密过程出错|", app.Box)
             End Using
+            Assert.Equal(save.Bytes(), File.ReadAllBytes(TestSave.LevelDat))
         Next
     End Sub
 

@@ -1,15 +1,18 @@
 ''' <summary>The tab 物品转换 and its 转换, on the item in the first hotbar slot.</summary>
 Public Class ItemTests
 
-    <Fact>
-    Public Sub ConvertWritesIdCountDamageAndSubtype()
+    ''' <summary>Spawn eggs (383) and potions (373) have a two-byte subtype.</summary>
+    <Theory>
+    <InlineData(383, 255)>
+    <InlineData(373, 300)>
+    Public Sub ConvertWritesIdCountDamageAndSubtype(id As Short, subtype As Short)
         Dim save As New TestSave()
         save.Write()
         Using app As New FormDriver()
-            app.Type("TextBoxS1", "383").Choose("ComboBoxS1", 1).Type("TextBoxDamage", "5").Type("TextBoxSubType", "300").Run(4)
+            app.Type("TextBoxS1", CStr(id)).Choose("ComboBoxS1", 1).Type("TextBoxDamage", "5").Type("TextBoxSubType", CStr(subtype)).Run(4)
             Assert.Empty(app.Boxes)
         End Using
-        save.Items(0) = TestSave.Item(0, 383, 5, 300, 64)
+        save.Items(0) = TestSave.Item(0, id, 5, subtype, 64)
         Assert.Equal(save.Bytes(), TestSave.Read())
     End Sub
 

@@ -38,4 +38,19 @@ Public Class ReadTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DayAndHourAreWholeHoursOfTheTicksOnTheReadAndBasicTabs()
+        ' Day 90000, hour 5 and half an hour: past the Int32 range, and not a whole hour.
+        Call New TestSave With {.Time0 = 2159975500L}.Write()
+        Using app As New FormDriver()
+            Dim shown = Function() {app.Find(Of Label)("LabelDay").Text, app.Find(Of Label)("LabelHour").Text}
+            app.Run(0)
+            Assert.Equal({"90000", "5"}, shown())
+            app.Find(Of Label)("LabelHour").Text = ""
+            app.Run(1)
+            Assert.Empty(app.Boxes)
+            Assert.Equal({"90000", "5"}, shown())
+        End Using
+    End Sub
+
 End Class

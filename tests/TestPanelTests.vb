@@ -60,6 +60,26 @@ Public Class TestPanelTests
                 app.Click(press(0))
                 Assert.Single(app.Boxes)
             End Using
+            Assert.Equal(save.Bytes(), File.ReadAllBytes(Path.Combine(TestSave.Folder, press(1))))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub EncryptingThatCannotWriteShowsWhy()
+        For Each press In {({"Button4", "level"}), ({"Button8", "200"})}
+            Dim save As New TestSave()
+            save.Write()
+            File.WriteAllBytes(Path.Combine(TestSave.Folder, press(1)), save.Bytes())
+            ' A folder where the packed file goes makes the packing fail.
+            Dim blocked = Directory.CreateDirectory(Path.Combine(TestSave.Folder, press(1) & ".gz"))
+            Try
+                Using app = PanelDriver()
+                    app.Click(press(0))
+                    Assert.Contains(blocked.FullName, app.Box)
+                End Using
+            Finally
+                blocked.Delete()
+            End Try
         Next
     End Sub
 

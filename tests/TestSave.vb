@@ -17,6 +17,7 @@ Public Class TestSave
     Public WalkSpeed As Single = 0.1F
     Public Items As New List(Of Byte()) From {Item(0, 276, 7)}
     Public Effects As New List(Of Byte())
+    Public Notifier As String = "the_uncrafted_trigger_notifier_"
 
     ''' <summary>Where the program looks for level.dat; the tests' own output folder.</summary>
     Public Shared ReadOnly Property Folder As String
@@ -50,7 +51,7 @@ Public Class TestSave
             IntTag("spawn_x", Spawn(0)), IntTag("spawn_y", Spawn(1)), IntTag("spawn_z", Spawn(2)),
             IntTag("earliest_version_run_in_here", 1), IntTag("latest_Map_version_read_in", 2), IntTag("LMRN", 3),
             CompoundTag("Player", player.ToArray()),
-            ByteTag("the_uncrafted_trigger_notifier_", 0),
+            ByteTag(Notifier, 0),
             Tag(4, "LastPlayed", New Byte(7) {}), Tag(4, "RandomSeed", New Byte(7) {}), Tag(4, "SizeOnDisk", New Byte(7) {}),
             IntTag("GameType", 0), IntTag("rainTime", 0), IntTag("thunderTime", 0), IntTag("version", 19133),
             ByteTag("raining", 0), ByteTag("thundering", 0), ByteTag("hardcore", 0)))
