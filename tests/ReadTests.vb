@@ -1,4 +1,4 @@
-''' <summary>The tab 信息读取 and its 读取, and the spawn point that the basic tab shows too.</summary>
+''' <summary>The tab 信息读取 and its 读取, and the spawn point, day and hour that the basic tab shows too.</summary>
 Public Class ReadTests
 
     <Fact>
