@@ -29,7 +29,7 @@ Partial Public Class mitefc
         thisfile = Application.StartupPath + "\" + "level"
         s2 = Application.StartupPath + "\" + "level.dat"
         str1 = Application.StartupPath + "\" + "level.gz"
-        Dim Compressed As String, Decompressed As String, myPath As String
+        Dim Compressed As String, Decompressed As String
         Try
             ' level.dat is renamed to level.gz for decompression, then renamed back (in the Catch
             ' if decompression throws). After this block, level.dat still holds the compressed
@@ -49,10 +49,7 @@ Partial Public Class mitefc
         End If
         ' myData keeps the decompressed save. myHex keeps a text copy of every byte and is the
         ' only copy of the original tail once myData is truncated.
-        ReDim myData(0)
         myData = My.Computer.FileSystem.ReadAllBytes(thisfile)
-        Dim stringAN As String
-        stringAN = ""
         lng_count = UBound(myData)
         ReDim myHex(lng_count)
         For j_start = 0 To lng_count
@@ -62,8 +59,7 @@ Partial Public Class mitefc
             If Len(th) = 1 Then th = "0" & th
             myHex(j_start) = th
         Next
-        Dim bingoh As Long, bingoi As Long, bingob As Long
-        bingob = 0
+        Dim bingoh As Long, bingoi As Long
         bingoh = 0
         bingoi = 0
         ' Stops when pos + 10 reaches UBound so the eight-byte look-ahead stays inside the array.
@@ -275,12 +271,9 @@ Partial Public Class mitefc
         TextBoxInfo.AppendText(TimeOfDay & " 完成")
 
         '显示时间  
-        Dim enddate As Date, tDiff As TimeSpan, tDiffSp As Date
+        Dim enddate As Date, tDiff As TimeSpan
 
         enddate = Now
-        tDiff = enddate.Subtract(start1)
-        tDiffSp = Date.FromOADate(tDiff.TotalMilliseconds())
-        myPath = Format(tDiffSp.ToOADate(), "0.00 ")
         tDiff = enddate - start1
         s3 = tDiff.ToString
         ' TimeSpan.ToString gives "hh:mm:ss.fffffff", so the fixed Mid positions pick hours,

@@ -68,7 +68,6 @@ Partial Public Class mitefc
             Exit Sub
         End If
 
-        myData = New Byte(0) {}
         myData = My.Computer.FileSystem.ReadAllBytes(pathout)
         vS = ""
         Dim maxIndex As Long = UBound(myData)
@@ -566,9 +565,6 @@ Partial Public Class mitefc
 
 
         Dim myTimeB As DateTime = Now
-        Dim diffTime As System.TimeSpan = myTimeB.Subtract(myTimeA)
-        Dim resultTime As Date = Date.FromOADate(diffTime.TotalMilliseconds)
-        Format(resultTime.ToOADate, "0.00 ")
         Dim TimeSp1 As TimeSpan = myTimeB - myTimeA
 
         Dim showTime As String

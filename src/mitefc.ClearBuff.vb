@@ -61,9 +61,7 @@ Partial Public Class mitefc
 
         '将level解密后读取数据、创建数据数组
         Dim length As Long
-        ReDim myData(0)
         myData = My.Computer.FileSystem.ReadAllBytes(strBUFF_path)
-        Dim str As String = ""  '空字符串
         ' UBound gives the last index, not the count. For a 1000-byte file, length is 999.
         length = UBound(myData)
         ReDim myHex(length)
@@ -80,7 +78,6 @@ Partial Public Class mitefc
         '第六阶段：替换，获取BUFF数据、替换BUFF数据
         '因为有可能出现连续BUFF，连续的第二个BUFF长度不一，所以要寻找下一个BUFF
         Dim lngA As Long = 0 '标记“07 66 6C 65 65 69 6E 67”
-        Dim lngB As Long = 0
         Dim lngC As Long = 0 '标记“1F 74 68 65 5F 75” 定位
         ' Every match is kept, so a later occurrence of either marker overwrites an earlier one,
         ' and the last one in the file wins.
@@ -160,10 +157,6 @@ Partial Public Class mitefc
 
         TextBoxInfo.AppendText(TimeOfDay + " " + "完成")
         Dim dTimeEnd As Date = Now
-        Dim dateChaZhi As TimeSpan = dTimeEnd.Subtract(dTimeStart)
-        Dim dt As DateTime = DateTime.FromOADate(dateChaZhi.TotalMilliseconds) '得到两个时间的差值
-        Dim nmin As String = Format(dt.ToOADate, "0.00 ")
-
         '改成利用TimeSpan类的Subtract方法求时间差值  
         Dim tmsTmp As TimeSpan = dTimeEnd - dTimeStart
         '并将它存在一个TimeSpan类型的变量里

@@ -15,7 +15,7 @@ Partial Public Class mitefc
         Dim l_num, l_i, l_j, l_k As Long
         Dim l_num_zfl(), E00() As Long
         '//以上是ICe 变量
-        Dim myHex22, myHexT, Q2 As String
+        Dim myHexT, Q2 As String
         Dim myLeftBy(), dat44(), E4(), E11(), myGuan() As Byte
         Dim performList() As String
         Dim f3 As String
@@ -44,9 +44,7 @@ Partial Public Class mitefc
             Exit Sub
         End If
 
-        ReDim myData(0)
         myData = My.Computer.FileSystem.ReadAllBytes(ls_folder)
-        myHex22 = ""
 
         l_num = UBound(myData)
         ReDim myHex(l_num)
@@ -495,7 +493,6 @@ Partial Public Class mitefc
         End If
         myE2(UBound(myE2) - 1) = "00"
         myE2(UBound(myE2)) = "7F"
-        ReDim performList(0)
         ReDim performList(UBound(myE1) + UBound(myE2) + UBound(myE3) + 2)
         For l_n As Integer = 0 To UBound(myE1)
             performList(l_n) = myE1(l_n)
@@ -547,7 +544,6 @@ Partial Public Class mitefc
         For l_n As Integer = 0 To UBound(performList)
             dat44(l_n) = Convert.ToByte(performList(l_n), 16)
         Next
-        ReDim myGuan(0)
         If myHex(i_Inventory) = "01" Then
             ReDim myGuan(UBound(myLeftBy) + UBound(dat44) + UBound(E4) + 2)
             For l_n As Integer = 0 To UBound(myLeftBy)
@@ -633,12 +629,6 @@ Partial Public Class mitefc
         End Try
         TextBoxInfo.AppendText(TimeOfDay & " 完成")
         Dim E3 As Date = Now()
-
-        Dim T66 As TimeSpan = E3.Subtract(T5)
-        Dim d2 As Date = Date.FromOADate(T66.TotalMilliseconds)
-
-
-        Format(d2.ToOADate, "0.00 ")
 
         Dim ts As TimeSpan = E3 - T5
         Dim sts As String = ts.ToString

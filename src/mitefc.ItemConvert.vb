@@ -24,7 +24,6 @@ Partial Public Class mitefc
 
         Dim myValue As Long
         Dim myValue2 As Long
-        Dim myNewHex As String
         Dim str_Hex As String
         Dim Fpath_config_gz As String
 
@@ -69,10 +68,8 @@ Partial Public Class mitefc
         If Not My.Computer.FileSystem.FileExists(Application.StartupPath & "\level") Then
             MsgBox("没有发现缓存文件level", , "错误3") : Exit Sub
         End If
-        ReDim myData(0)
         myData = My.Computer.FileSystem.ReadAllBytes(FilePath_levelStr)
         '主数组myePath-myHex结尾处序号,Ubound(x)代表最大的一个数
-        myNewHex = ""
         num_UB = UBound(myData)
         ' Each byte becomes two uppercase hex digits so the pattern tests can compare strings. For
         ' example, byte 10 gives "A", which is padded to "0A".
@@ -269,13 +266,6 @@ Partial Public Class mitefc
         tEnd = Now
 
         Dim dTime As TimeSpan '计算耗时
-
-        dTime = tEnd.Subtract(tStart)
-
-        Dim mtime As DateTime
-        mtime = DateTime.FromOADate(dTime.TotalMilliseconds)
-        Format(mtime.ToOADate(), "0.00 ")
-
 
         ' TimeSpan.ToString gives hh:mm:ss.fffffff. The Mid calls take hours, minutes, seconds and
         ' the first four fraction digits, which are ten-thousandths of a second. For example,

@@ -63,7 +63,6 @@ Partial Public Class mitefc
         strDateTime = Format(Now(), "yyyy_MM_dd_HH_mm_ss")
         strDate = Application.StartupPath & "\level.dat" '当前目录
         Dim dfe As String
-        dfe = Path.GetFileName(strDate)
         If Not System.IO.File.Exists(Application.StartupPath & "\level.dat") Then
             MsgBox("程序目录下，存档文件不存在")
         Else

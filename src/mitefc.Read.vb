@@ -58,7 +58,7 @@ Partial Public Class mitefc
             f = f & myHex(i_Day + k)
         Next
         Dim DataNowID, Day, Hour As Long
-        DataNowID = Convert.ToInt64(CLng("&H" & f)) '天数编号
+        DataNowID = CLng("&H" & f) '天数编号
         ' The +6000 offset makes counter 0 read as day 1, hour 6. Counter 18000 gives 24000\1000 =
         ' 24, so day 24\24+1 = 2 and hour 24 Mod 24 = 0.
         Day = (DataNowID + 6000) \ 1000 \ 24 + 1
@@ -96,7 +96,7 @@ Partial Public Class mitefc
             f = ""
             ' The item id is two bytes, read big-endian.
             f = myHex(i_Slot1) & myHex(i_Slot1 + 1)
-            DataNowID = Convert.ToInt64(CInt("&H" & f))
+            DataNowID = CInt("&H" & f)
             TextBoxS1.Text = DataNowID
             LabelShowID.Text = DataNowID
         End If
@@ -241,7 +241,7 @@ Partial Public Class mitefc
 
 
         ' The timer is a 4-byte big-endian count divided by 20. 2400 gives 120, shown as 2分0秒.
-        promeWalkSpeed = Convert.ToInt64(CDec("&H" & myHex(i_TangNiaoBing) & myHex(i_TangNiaoBing + 1) & myHex(i_TangNiaoBing + 2) & myHex(i_TangNiaoBing + 3)))
+        promeWalkSpeed = CLng("&H" & myHex(i_TangNiaoBing) & myHex(i_TangNiaoBing + 1) & myHex(i_TangNiaoBing + 2) & myHex(i_TangNiaoBing + 3))
         promeWalkSpeed = promeWalkSpeed / 20
         LabelIsTang.Text = (promeWalkSpeed \ 60) & "分" & (promeWalkSpeed Mod 60) & "秒"
 
@@ -317,9 +317,6 @@ Partial Public Class mitefc
         TextBoxInfo.AppendText(TimeOfDay & " 完成")
 
         Dim t3 = Now
-        Dim timeDiff As TimeSpan = t3.Subtract(t2)
-        Dim myD As DateTime = DateTime.FromOADate(timeDiff.TotalMilliseconds)
-        Dim result = Format(myD.ToOADate(), "0.00 ")
         Dim t4 = t3 - t2
         Dim t As String = t4.ToString
         ' These positions follow the TimeSpan text "hh:mm:ss.fffffff". Zero parts are dropped, and
