@@ -55,7 +55,7 @@ Partial Public Class mitefc
             My.Computer.FileSystem.RenameFile(pathGz, "level.dat")
         Catch ex As Exception
             If File.Exists(pathDat) = False Then My.Computer.FileSystem.RenameFile(pathGz, "level.dat")
-            MsgBox(ex.Message, 0, "解密过程出错")
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "解密过程出错")
             Exit Sub
         End Try
 
@@ -64,7 +64,7 @@ Partial Public Class mitefc
         '========================end======================
         '读取直接的十六进制码----------------------------------------------------------------------
         If My.Computer.FileSystem.FileExists(Application.StartupPath & "\level") = False Then
-            MsgBox("没有发现缓存文件level", 0, "错误3")
+            MsgBox("没有发现缓存文件level", MsgBoxStyle.OkOnly, "错误3")
             Exit Sub
         End If
 
@@ -281,7 +281,7 @@ Partial Public Class mitefc
 
         '写入存活天数-----------------------------------------------------------------------------
         If IsNumeric(TextBoxD.Text) = False Then
-            MsgBox("输入的生存天数不是数字", 0, "中断修改")
+            MsgBox("输入的生存天数不是数字", MsgBoxStyle.OkOnly, "中断修改")
             Exit Sub
         End If
 
@@ -390,7 +390,7 @@ Partial Public Class mitefc
 
         If CheckBoxNow.Checked = True Then
             If IsNumeric(TextBoxNowX.Text) = False Or IsNumeric(TextBoxNowY.Text) = False Or IsNumeric(TextBoxNowZ.Text) = False Then
-                MsgBox("输入的坐标不是数字", 0, "错误的坐标")
+                MsgBox("输入的坐标不是数字", MsgBoxStyle.OkOnly, "错误的坐标")
                 Exit Sub
             End If
 
@@ -467,7 +467,7 @@ Partial Public Class mitefc
             ' This check runs whether or not experience writing is checked, so a non-numeric entry
             ' stops the save before any file is written.
             TextBoxInfo.AppendText(TimeOfDay & " 中断：不是数字")                    '输出时间
-            MsgBox("输入的内容不是数字", 0, "中断")
+            MsgBox("输入的内容不是数字", MsgBoxStyle.OkOnly, "中断")
             Exit Sub
         End If
 
@@ -508,7 +508,7 @@ Partial Public Class mitefc
                 Debug.Print("写入正值")
             Else
                 TextBoxInfo.AppendText(TimeOfDay & " 中断：超出范围")                    '输出时间
-                MsgBox("输入的数字过大或过小，应在-40~2147483646之间，请重试！", 0, "中断")
+                MsgBox("输入的数字过大或过小，应在-40~2147483646之间，请重试！", MsgBoxStyle.OkOnly, "中断")
                 Exit Sub
             End If
 
@@ -540,7 +540,7 @@ Partial Public Class mitefc
         '加密开始----------------------------
         Try
             If System.IO.File.Exists(pathout) = False Then
-                MsgBox("程序目录未发现level临时文件", 0, "诡异的文件消失")
+                MsgBox("程序目录未发现level临时文件", MsgBoxStyle.OkOnly, "诡异的文件消失")
                 Exit Sub
             End If
 

@@ -55,7 +55,7 @@ Partial Public Class mitefc
 
         '处理level临时文件
         If My.Computer.FileSystem.FileExists(Application.StartupPath & "\level") = False Then
-            MsgBox("没有发现缓存文件level", 0, "错误3")
+            MsgBox("没有发现缓存文件level", MsgBoxStyle.OkOnly, "错误3")
             Exit Sub
         End If
 
@@ -99,7 +99,7 @@ Partial Public Class mitefc
         ' lngC, so there are no effects to remove. A save lacking either marker is left alone too.
         If lngA = 0 Or lngA + 3 >= lngC Then '如果没有BUFF，则中断代码
             Debug.Print("这个存档没有BUFF")
-            MsgBox("这个存档根本没有BUFF", 0, "中断修改")
+            MsgBox("这个存档根本没有BUFF", MsgBoxStyle.OkOnly, "中断修改")
             TextBoxInfo.AppendText(TimeOfDay + " " + "中断無BUFF")
             Exit Sub
         End If
