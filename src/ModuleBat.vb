@@ -3,14 +3,14 @@ Imports System.Text
 Module ModuleBat
 
     Public Function RunBatDe()
-        Dim datname As String = Application.StartupPath + "\decom.bat"
+        Dim batname As String = Application.StartupPath + "\decom.bat"
 
         ' The attributes are reset to normal first, because the script is left hidden and system,
         ' and a read-only file cannot be deleted.
-        If My.Computer.FileSystem.FileExists(datname) Then
+        If My.Computer.FileSystem.FileExists(batname) Then
             Try
-                SetAttr(datname, vbNormal)
-                My.Computer.FileSystem.DeleteFile(datname)
+                SetAttr(batname, vbNormal)
+                My.Computer.FileSystem.DeleteFile(batname)
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -36,14 +36,14 @@ Module ModuleBat
 @del %0"
         ' Written in the system default ANSI encoding rather than UTF-8, so cmd reads the Chinese
         ' text in the local code page.
-        My.Computer.FileSystem.WriteAllText(datname, strText, False, Encoding.Default)
-        SetAttr(datname, FileAttribute.Hidden Or FileAttribute.System)
+        My.Computer.FileSystem.WriteAllText(batname, strText, False, Encoding.Default)
+        SetAttr(batname, FileAttribute.Hidden Or FileAttribute.System)
 
-        Dim studentid As Integer = 2
+        Dim batArg As Integer = 2
 
         Dim p As Process
-        ' studentid is passed as the argument "2". The script never reads %1.
-        p = System.Diagnostics.Process.Start("cmd", "/c """ & System.Windows.Forms.Application.StartupPath & "\decom.bat"" " & studentid)
+        ' batArg is passed as the argument "2". The script never reads %1.
+        p = System.Diagnostics.Process.Start("cmd", "/c """ & System.Windows.Forms.Application.StartupPath & "\decom.bat"" " & batArg)
         ' This blocks the calling thread, including the form when called from it, until the batch
         ' window closes.
         p.WaitForExit()     '等待bat运行完毕，代码执行到这里停止
@@ -55,12 +55,12 @@ Module ModuleBat
     ''' This works like RunBatDe, except for the file name and the displayed text.
     ''' </summary>
     Public Function RunBatCe()
-        Dim datname As String = Application.StartupPath + "\com.bat"
+        Dim batname As String = Application.StartupPath + "\com.bat"
 
-        If My.Computer.FileSystem.FileExists(datname) Then
+        If My.Computer.FileSystem.FileExists(batname) Then
             Try
-                SetAttr(datname, vbNormal)
-                My.Computer.FileSystem.DeleteFile(datname)
+                SetAttr(batname, vbNormal)
+                My.Computer.FileSystem.DeleteFile(batname)
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -82,13 +82,13 @@ Module ModuleBat
 @attrib -h -s -r -a %0
 @echo -...
 @del %0"
-        My.Computer.FileSystem.WriteAllText(datname, strText, False, Encoding.Default)
-        SetAttr(datname, FileAttribute.Hidden Or FileAttribute.System)
+        My.Computer.FileSystem.WriteAllText(batname, strText, False, Encoding.Default)
+        SetAttr(batname, FileAttribute.Hidden Or FileAttribute.System)
 
-        Dim studentid As Integer = 2
+        Dim batArg As Integer = 2
 
         Dim p As Process
-        p = System.Diagnostics.Process.Start("cmd", "/c """ & System.Windows.Forms.Application.StartupPath & "\com.bat"" " & studentid)
+        p = System.Diagnostics.Process.Start("cmd", "/c """ & System.Windows.Forms.Application.StartupPath & "\com.bat"" " & batArg)
         p.WaitForExit()     '等待bat运行完毕，代码执行到这里停止
         p.Close()
         Return 0

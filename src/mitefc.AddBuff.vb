@@ -29,7 +29,7 @@ Partial Public Class mitefc
         thisfile = Application.StartupPath + "\" + "level"
         s2 = Application.StartupPath + "\" + "level.dat"
         str1 = Application.StartupPath + "\" + "level.gz"
-        Dim Compressed As String, Decompressed As String
+        Dim usedHours As String, usedMinutes As String
         Try
             ' level.dat is renamed to level.gz for decompression, then renamed back (in the Catch
             ' if decompression throws). After this block, level.dat still holds the compressed
@@ -278,18 +278,18 @@ Partial Public Class mitefc
         s3 = tDiff.ToString
         ' TimeSpan.ToString gives "hh:mm:ss.fffffff", so the fixed Mid positions pick hours,
         ' minutes, seconds and the first four fraction digits.
-        Compressed = Mid(s3, 1, 2)
-        Decompressed = Mid(s3, 4, 2)
+        usedHours = Mid(s3, 1, 2)
+        usedMinutes = Mid(s3, 4, 2)
         filebak = Mid(s3, 7, 2)
         s2 = Mid(s3, 10, 4)
-        If Compressed = "00" Then Compressed = "" Else Compressed &= "时"
-        If Decompressed = "00" Then Decompressed = "" Else Decompressed &= "分"
+        If usedHours = "00" Then usedHours = "" Else usedHours &= "时"
+        If usedMinutes = "00" Then usedMinutes = "" Else usedMinutes &= "分"
         If filebak = "00" Then filebak = "" Else filebak &= "秒"
         ' Four fraction digits divided by 10 give milliseconds. For example, "01.2345678" yields
         ' "2345", which becomes 234.5.
         s2 = CInt(s2) / 10 & "毫秒"
 
-        TextBoxInfo.AppendText("耗时:" & Compressed & Decompressed & filebak & s2)
+        TextBoxInfo.AppendText("耗时:" & usedHours & usedMinutes & filebak & s2)
 
     End Sub
 

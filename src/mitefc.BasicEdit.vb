@@ -11,7 +11,7 @@ Partial Public Class mitefc
         '-------基础修改-------
         TextBoxInfo.AppendText("基础修改" & vbCrLf)
         Dim hstr1 As String
-        Dim hstr2 As Long
+        Dim iCoord As Long
         Dim NowDay As Long
         Dim NowHour As Long
         Dim NowTime As Long
@@ -21,7 +21,7 @@ Partial Public Class mitefc
         Dim bakPath As String
         Dim timeHex As String
 
-        Dim PathTest As String = Application.StartupPath & "\level.dat"
+        Dim pathLevelDat As String = Application.StartupPath & "\level.dat"
 
         If File.Exists(Application.StartupPath & "\level.dat") = False Then
             MsgBox("程序目录下，存档文件level.dat不存在")
@@ -34,7 +34,7 @@ Partial Public Class mitefc
 
         ' The backup is taken before anything is changed, and its name carries the time to the
         ' second.
-        My.Computer.FileSystem.CopyFile(PathTest, bakPath, True)
+        My.Computer.FileSystem.CopyFile(pathLevelDat, bakPath, True)
 
 
         Dim pathout As String
@@ -191,14 +191,14 @@ Partial Public Class mitefc
 
         'i_X-----------------------------------------------------------------
 
-        hstr2 = i_X
+        iCoord = i_X
 
-        If myHex(hstr2) = "00" Then
-            LabelX.Text = CType("&H" & myHex(hstr2) & myHex(hstr2 + 1) & myHex(hstr2 + 2) & myHex(hstr2 + 3), Integer)
-        ElseIf myHex(hstr2) = "FF" Then
+        If myHex(iCoord) = "00" Then
+            LabelX.Text = CType("&H" & myHex(iCoord) & myHex(iCoord + 1) & myHex(iCoord + 2) & myHex(iCoord + 3), Integer)
+        ElseIf myHex(iCoord) = "FF" Then
             ' A leading FF marks a negative coordinate, shown as its distance from 100000000 with a
             ' minus sign. A leading byte other than 00 or FF leaves the label as it was.
-            NowTime = &H100000000L - CType("&H" & myHex(hstr2) & myHex(hstr2 + 1) & myHex(hstr2 + 2) & myHex(hstr2 + 3), Long)
+            NowTime = &H100000000L - CType("&H" & myHex(iCoord) & myHex(iCoord + 1) & myHex(iCoord + 2) & myHex(iCoord + 3), Long)
             LabelX.Text = "-" & NowTime
         End If
 
@@ -206,12 +206,12 @@ Partial Public Class mitefc
 
         'i_Y-----------------------------------------------------------------
 
-        hstr2 = i_Y
+        iCoord = i_Y
 
-        If myHex(hstr2) = "00" Then
-            LabelY.Text = CType("&H" & myHex(hstr2) & myHex(hstr2 + 1) & myHex(hstr2 + 2) & myHex(hstr2 + 3), Integer)
-        ElseIf myHex(hstr2) = "FF" Then
-            NowTime = &H100000000L - CType("&H" & myHex(hstr2) & myHex(hstr2 + 1) & myHex(hstr2 + 2) & myHex(hstr2 + 3), Long)
+        If myHex(iCoord) = "00" Then
+            LabelY.Text = CType("&H" & myHex(iCoord) & myHex(iCoord + 1) & myHex(iCoord + 2) & myHex(iCoord + 3), Integer)
+        ElseIf myHex(iCoord) = "FF" Then
+            NowTime = &H100000000L - CType("&H" & myHex(iCoord) & myHex(iCoord + 1) & myHex(iCoord + 2) & myHex(iCoord + 3), Long)
             LabelY.Text = "-" & NowTime
         End If
 
@@ -219,12 +219,12 @@ Partial Public Class mitefc
 
         'i_Z-----------------------------------------------------------------
 
-        hstr2 = i_Z
+        iCoord = i_Z
 
-        If myHex(hstr2) = "00" Then
-            LabelZ.Text = CType("&H" & myHex(hstr2) & myHex(hstr2 + 1) & myHex(hstr2 + 2) & myHex(hstr2 + 3), Integer)
-        ElseIf myHex(hstr2) = "FF" Then
-            NowTime = &H100000000L - CType("&H" & myHex(hstr2) & myHex(hstr2 + 1) & myHex(hstr2 + 2) & myHex(hstr2 + 3), Long)
+        If myHex(iCoord) = "00" Then
+            LabelZ.Text = CType("&H" & myHex(iCoord) & myHex(iCoord + 1) & myHex(iCoord + 2) & myHex(iCoord + 3), Integer)
+        ElseIf myHex(iCoord) = "FF" Then
+            NowTime = &H100000000L - CType("&H" & myHex(iCoord) & myHex(iCoord + 1) & myHex(iCoord + 2) & myHex(iCoord + 3), Long)
             LabelZ.Text = "-" & NowTime
         End If
 
@@ -471,19 +471,19 @@ Partial Public Class mitefc
             Exit Sub
         End If
 
-        Dim str3 As Integer
-        str3 = CType(TextBoxExp.Text, Integer)                                  '经验值的具体数字
+        Dim expValue As Integer
+        expValue = CType(TextBoxExp.Text, Integer)                                  '经验值的具体数字
 
 
         If CheckBoxExp.Checked = True Then
 
-            If str3 < 0 And str3 > -41 Then                                     '写入负等级
+            If expValue < 0 And expValue > -41 Then                                     '写入负等级
                 TextBoxInfo.AppendText(TimeOfDay & " 写入了负等级" & vbCrLf)                    '输出时间
                 ' A level from -1 to -40 is stored as 0x10000 plus 20 per level, padded with F to
                 ' eight hex digits; -1 gives 65516 = FFEC, written as FF FF FF EC, and -40 gives
                 ' FFFFFCE0.
-                str3 = &H10000 + str3 * &H14
-                yS = Hex(str3)
+                expValue = &H10000 + expValue * &H14
+                yS = Hex(expValue)
                 If Len(yS) < 8 Then
                     For M = 1 To (8 - Len(yS))
                         yS = "F" & yS
@@ -493,10 +493,10 @@ Partial Public Class mitefc
                     myData(i_Exp + (M - 1) / 2) = Convert.ToByte(Mid(yS, M, 2), 16)
                 Next M
                 Debug.Print("写入负值")
-            ElseIf str3 >= 0 And str3 < 2147483646 Then                         '写入正值
+            ElseIf expValue >= 0 And expValue < 2147483646 Then                         '写入正值
                 ' Positive values are zero-padded to eight digits and written big-endian. The
                 ' accepted range is 0 to 2147483645.
-                yS = Hex(str3)
+                yS = Hex(expValue)
                 If Len(yS) < 8 Then
                     For M = 1 To (8 - Len(yS))
                         yS = "0" & yS

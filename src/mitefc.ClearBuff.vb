@@ -37,16 +37,16 @@ Partial Public Class mitefc
 
         '修改完成后打包成level.gz，文件名改为level.dat即可进入游戏
         '（真想不到>29MB的文件，改扩展名竟然可以兼容）
-        Dim strDeda As String = Application.StartupPath + "\level.dat"
+        Dim strDatPath As String = Application.StartupPath + "\level.dat"
         Dim FileGzipFrom As String = Application.StartupPath + "\level.gz"
         Try
             ' The save is renamed to .gz for decompression and renamed back afterwards. If
             ' DecompressFile throws, the Catch renames it back, and the run stops here.
-            My.Computer.FileSystem.RenameFile(strDeda, "level.gz")
+            My.Computer.FileSystem.RenameFile(strDatPath, "level.gz")
             DecompressFile(FileGzipFrom, strBUFF_path)
             My.Computer.FileSystem.RenameFile(FileGzipFrom, "level.dat")
         Catch ex As Exception
-            If File.Exists(strDeda) = False Then My.Computer.FileSystem.RenameFile(FileGzipFrom, "level.dat")
+            If File.Exists(strDatPath) = False Then My.Computer.FileSystem.RenameFile(FileGzipFrom, "level.dat")
             MsgBox(ex.Message, , "解密过程出错")
             Exit Sub   '结束代码
         End Try

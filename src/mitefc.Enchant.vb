@@ -2,7 +2,7 @@ Partial Public Class mitefc
     Inherits Form
 
     Private Sub ButtonT2_Click(sender As Object, e As EventArgs) Handles ButtonT2.Click
-        Dim T5 As Date = Now()
+        Dim dtmStart As Date = Now()
         TextBoxInfo.Text = ""
         TextBoxInfo.AppendText("附魔相关" & vbNewLine)
         bln_EnNum = False
@@ -11,7 +11,7 @@ Partial Public Class mitefc
         Dim F1, F2, ls_gz As String
         F1 = Application.StartupPath & "\" & "level.dat"
         '//以上是存档档级 变量
-        Dim ls_folder, ls_ToName2 As String
+        Dim ls_level, ls_ToName2 As String
         Dim l_num, l_i, l_j, l_k As Long
         Dim l_num_zfl(), E00() As Long
         '//以上是ICe 变量
@@ -26,12 +26,12 @@ Partial Public Class mitefc
         ls_ToName2 = dtmNow2 & "_level.dat"
         f3 = Application.StartupPath & "\" & "【备份】\" & ls_ToName2
         My.Computer.FileSystem.CopyFile(F1, f3, True)
-        ls_folder = Application.StartupPath & "\" & "level"
+        ls_level = Application.StartupPath & "\" & "level"
         F2 = Application.StartupPath & "\" & "level.dat"
         ls_gz = Application.StartupPath & "\" & "level.gz"
         Try
             My.Computer.FileSystem.RenameFile(F2, "level.gz")
-            DecompressFile(ls_gz, ls_folder)
+            DecompressFile(ls_gz, ls_level)
             My.Computer.FileSystem.RenameFile(ls_gz, "level.dat")
         Catch ex As Exception
             If Not IO.File.Exists(F2) Then My.Computer.FileSystem.RenameFile(ls_gz, "level.dat")
@@ -44,7 +44,7 @@ Partial Public Class mitefc
             Exit Sub
         End If
 
-        myData = My.Computer.FileSystem.ReadAllBytes(ls_folder)
+        myData = My.Computer.FileSystem.ReadAllBytes(ls_level)
 
         l_num = UBound(myData)
         ReDim myHex(l_num)
@@ -615,11 +615,11 @@ Partial Public Class mitefc
 
         TextBoxInfo.AppendText(TimeOfDay & " 加密")
         Try
-            If Not IO.File.Exists(ls_folder) Then
+            If Not IO.File.Exists(ls_level) Then
                 MsgBox("程序目录未发现level临时文件", , "诡异的文件消失")
                 Exit Sub
             End If
-            CompressFile(ls_folder, ls_gz)
+            CompressFile(ls_level, ls_gz)
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\" & "level.dat") Then
                 My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\" & "level.dat")
             End If
@@ -628,9 +628,9 @@ Partial Public Class mitefc
             MsgBox(ex.Message)
         End Try
         TextBoxInfo.AppendText(TimeOfDay & " 完成")
-        Dim E3 As Date = Now()
+        Dim dtmEnd As Date = Now()
 
-        Dim ts As TimeSpan = E3 - T5
+        Dim ts As TimeSpan = dtmEnd - dtmStart
         Dim sts As String = ts.ToString
         ls_Hour = Mid(sts, 1, 2)
         ls_Minute = Mid(sts, 4, 2)

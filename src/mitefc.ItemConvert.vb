@@ -11,27 +11,27 @@ Partial Public Class mitefc
     Private Sub ButtonT4_Click(sender As Object, e As EventArgs) Handles ButtonT4.Click
         Dim tStart As Date '开始时间
         Dim tEnd As Date '结束时间
-        Dim str_Min1 As String '耗时-时
-        Dim str_Min2 As String '耗时-分
-        Dim str_Min3 As String '耗时-秒
-        Dim str_Min4 As String '耗时-毫秒
+        Dim str_Hour As String '耗时-时
+        Dim str_Minute As String '耗时-分
+        Dim str_Second As String '耗时-秒
+        Dim str_Millisecond As String '耗时-毫秒
         Dim str_Time As String
         tStart = Now
         TextBoxInfo.Text = ""
         TextBoxInfo.AppendText("物品转换" + vbNewLine)
-        Dim str_NowTiem As String
-        str_NowTiem = Format(DateTime.Now, "yyyy_MM_dd_HH_mm_ss")
+        Dim str_NowTime As String
+        str_NowTime = Format(DateTime.Now, "yyyy_MM_dd_HH_mm_ss")
 
         Dim myValue As Long
         Dim myValue2 As Long
         Dim str_Hex As String
-        Dim Fpath_config_gz As String
+        Dim FilePath_levelGz As String
 
-        Dim FilePath_cached As String
-        Dim FilePath_backups As String
+        Dim FilePath_backup As String
+        Dim FileName_backup As String
         Dim FilePath_LevelDat As String = Application.StartupPath & "\level.dat"
         Dim FilePath_levelStr As String
-        Dim s_Lang As String
+        Dim s_Byte As String
         Dim num_UB As Long
 
         If Not System.IO.File.Exists(Application.StartupPath & "\level.dat") Then
@@ -39,14 +39,14 @@ Partial Public Class mitefc
             Exit Sub
         End If
 
-        FilePath_backups = str_NowTiem & "_level.dat"
-        FilePath_cached = Application.StartupPath & "\" & "【备份】\" & FilePath_backups
-        My.Computer.FileSystem.CopyFile(FilePath_LevelDat, FilePath_cached, True)
+        FileName_backup = str_NowTime & "_level.dat"
+        FilePath_backup = Application.StartupPath & "\" & "【备份】\" & FileName_backup
+        My.Computer.FileSystem.CopyFile(FilePath_LevelDat, FilePath_backup, True)
 
         FilePath_levelStr = Application.StartupPath & "\level"
         '6 解密
         FilePath_LevelDat = Application.StartupPath & "\level.dat"
-        Fpath_config_gz = Application.StartupPath & "\" & "level.gz"
+        FilePath_levelGz = Application.StartupPath & "\" & "level.gz"
 
         '解压
         Try
@@ -54,10 +54,10 @@ Partial Public Class mitefc
             ' back straight after (in the Catch if decompression throws), so level.dat exists
             ' again even if a later step exits.
             My.Computer.FileSystem.RenameFile(FilePath_LevelDat, "level.gz")
-            ModuleZip.DecompressFile(Fpath_config_gz, FilePath_levelStr)
-            My.Computer.FileSystem.RenameFile(Fpath_config_gz, "level.dat")
+            ModuleZip.DecompressFile(FilePath_levelGz, FilePath_levelStr)
+            My.Computer.FileSystem.RenameFile(FilePath_levelGz, "level.dat")
         Catch ex As Exception
-            If Not System.IO.File.Exists(FilePath_LevelDat) Then My.Computer.FileSystem.RenameFile(Fpath_config_gz, "level.dat")
+            If Not System.IO.File.Exists(FilePath_LevelDat) Then My.Computer.FileSystem.RenameFile(FilePath_levelGz, "level.dat")
             MsgBox(ex.Message, , "解密过程出错")
             Exit Sub
         End Try
@@ -75,11 +75,11 @@ Partial Public Class mitefc
         ' example, byte 10 gives "A", which is padded to "0A".
         ReDim myHex(num_UB)
         For myValue = 0 To num_UB
-            s_Lang = Hex(myData(myValue))
-            If Len(s_Lang) = 1 Then
-                s_Lang = "0" & s_Lang
+            s_Byte = Hex(myData(myValue))
+            If Len(s_Byte) = 1 Then
+                s_Byte = "0" & s_Byte
             End If
-            myHex(myValue) = s_Lang
+            myHex(myValue) = s_Byte
         Next
         '============型号定位 begin============
         i_Slot1 = 0
@@ -250,14 +250,14 @@ Partial Public Class mitefc
                 Exit Sub
             End If
 
-            ModuleZip.CompressFile(FilePath_levelStr, Fpath_config_gz)
+            ModuleZip.CompressFile(FilePath_levelStr, FilePath_levelGz)
 
             ' RenameFile fails if the target exists, so the old level.dat is removed, once the
             ' packed file is written, before level.gz is renamed to it.
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\" & "level.dat") Then
                 My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\level.dat")
             End If
-            My.Computer.FileSystem.RenameFile(Fpath_config_gz, "level.dat")
+            My.Computer.FileSystem.RenameFile(FilePath_levelGz, "level.dat")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -272,15 +272,15 @@ Partial Public Class mitefc
         ' "00:00:01.2345678" shows "01秒234.5毫秒".
         dTime = tEnd - tStart '求时间之差
         str_Time = dTime.ToString
-        str_Min1 = Mid(str_Time, 1, 2)
-        str_Min2 = Mid(str_Time, 4, 2)
-        str_Min3 = Mid(str_Time, 7, 2)
-        str_Min4 = Mid(str_Time, 10, 4)
-        If str_Min1 = "00" Then str_Min1 = "" Else str_Min1 = str_Min1 & "时"
-        If str_Min2 = "00" Then str_Min2 = "" Else str_Min2 = str_Min2 & "分"
-        If str_Min3 = "00" Then str_Min3 = "" Else str_Min3 = str_Min3 & "秒"
-        str_Min4 = CInt(str_Min4) / 10 & "毫秒"
-        TextBoxInfo.AppendText("耗时:" & str_Min1 & str_Min2 & str_Min3 & str_Min4)
+        str_Hour = Mid(str_Time, 1, 2)
+        str_Minute = Mid(str_Time, 4, 2)
+        str_Second = Mid(str_Time, 7, 2)
+        str_Millisecond = Mid(str_Time, 10, 4)
+        If str_Hour = "00" Then str_Hour = "" Else str_Hour = str_Hour & "时"
+        If str_Minute = "00" Then str_Minute = "" Else str_Minute = str_Minute & "分"
+        If str_Second = "00" Then str_Second = "" Else str_Second = str_Second & "秒"
+        str_Millisecond = CInt(str_Millisecond) / 10 & "毫秒"
+        TextBoxInfo.AppendText("耗时:" & str_Hour & str_Minute & str_Second & str_Millisecond)
     End Sub
     Private Sub ButtonT5_Click(sender As Object, e As EventArgs) Handles ButtonT5.Click
         Application.Exit()

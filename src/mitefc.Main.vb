@@ -59,24 +59,24 @@ Partial Public Class mitefc
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim strDateTime As String
-        Dim strDate As String
+        Dim strDatPath As String
         strDateTime = Format(Now(), "yyyy_MM_dd_HH_mm_ss")
-        strDate = Application.StartupPath & "\level.dat" '当前目录
-        Dim dfe As String
+        strDatPath = Application.StartupPath & "\level.dat" '当前目录
+        Dim strBakName As String
         If Not System.IO.File.Exists(Application.StartupPath & "\level.dat") Then
             MsgBox("程序目录下，存档文件不存在")
         Else
-            dfe = strDateTime & "_level.dat"
+            strBakName = strDateTime & "_level.dat"
             Dim strBak As String
-            strBak = Application.StartupPath & "\【备份】\" & dfe
+            strBak = Application.StartupPath & "\【备份】\" & strBakName
             ' Two backups taken within the same second get the same name; the later one replaces
             ' the earlier, as this button only unpacks and leaves level.dat as it was.
-            My.Computer.FileSystem.CopyFile(strDate, strBak, True)
+            My.Computer.FileSystem.CopyFile(strDatPath, strBak, True)
             Try
-                Dim NO大后缀 As String
+                Dim noext_path_ As String
                 Dim dat_path_ As String
                 Dim gz_path_ As String
-                NO大后缀 = Application.StartupPath & "\level"
+                noext_path_ = Application.StartupPath & "\level"
                 dat_path_ = Application.StartupPath & "\level.dat"
                 gz_path_ = Application.StartupPath & "\level.gz"
                 ' The file is renamed to .gz only for DecompressFile and renamed back afterwards,
@@ -84,10 +84,10 @@ Partial Public Class mitefc
                 My.Computer.FileSystem.RenameFile(dat_path_, "level.gz")
                 ' The unpacked data goes to "level" with no extension. Button4_Click packs that
                 ' same file back.
-                ModuleZip.DecompressFile(gz_path_, NO大后缀)
+                ModuleZip.DecompressFile(gz_path_, noext_path_)
                 My.Computer.FileSystem.RenameFile(gz_path_, "level.dat")
             Catch ex As Exception
-                If Not File.Exists(strDate) Then My.Computer.FileSystem.RenameFile(Application.StartupPath & "\level.gz", "level.dat")
+                If Not File.Exists(strDatPath) Then My.Computer.FileSystem.RenameFile(Application.StartupPath & "\level.gz", "level.dat")
                 MsgBox(ex.Message)
             End Try
 
@@ -99,17 +99,17 @@ Partial Public Class mitefc
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Try
-            Dim NO大后缀 As String
+            Dim noext_path_ As String
             Dim gz_path_ As String
-            NO大后缀 = Application.StartupPath & "\level"
-            If Not File.Exists(NO大后缀) Then
+            noext_path_ = Application.StartupPath & "\level"
+            If Not File.Exists(noext_path_) Then
                 MsgBox("程序目录未发现level临时文件，请先去B站看本软件教程再使用", , "防呆检测")
                 Exit Sub
             End If
             gz_path_ = Application.StartupPath & "\level.gz"
             ' The old level.dat is deleted only once the packed file is written, so a failed
             ' CompressFile leaves it in place.
-            ModuleZip.CompressFile(NO大后缀, gz_path_)
+            ModuleZip.CompressFile(noext_path_, gz_path_)
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\level.dat") Then
                 My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\level.dat")
             End If
@@ -233,35 +233,35 @@ Partial Public Class mitefc
         '第五部，原级.gz改名为原级.dat
         '------第一部，确认时间日期------
         Dim strDateTime As String
-        Dim strDate As String
+        Dim strDatPath As String
         strDateTime = Format(Now(), "yyyy_MM_dd_HH_mm_ss")
         ' The file name comes from TextBox1 as typed. An empty box gives "\.dat".
-        strDate = Application.StartupPath & "\" & TextBox1.Text & ".dat" '当前目录
+        strDatPath = Application.StartupPath & "\" & TextBox1.Text & ".dat" '当前目录
         '------第二步，复制原级。dat为原级-yyyy-MM-dd-HH-mm-ss.dat------
 
         If Not System.IO.File.Exists(Application.StartupPath & "\" & TextBox1.Text & ".dat") Then
             MsgBox("程序目录下，" & TextBox1.Text & ".dat存档文件不存在")
         Else
-            Dim dfe As String
-            dfe = strDateTime & "_" & TextBox1.Text & ".dat"
+            Dim strBakName As String
+            strBakName = strDateTime & "_" & TextBox1.Text & ".dat"
             Dim strBak As String
-            strBak = Application.StartupPath & "\【备份】\" & dfe
-            My.Computer.FileSystem.CopyFile(strDate, strBak, True)
+            strBak = Application.StartupPath & "\【备份】\" & strBakName
+            My.Computer.FileSystem.CopyFile(strDatPath, strBak, True)
             '------第三（二）步，原级.dat改名为原级.gz------
             Try
-                Dim NO大后缀 As String
+                Dim noext_path_ As String
                 Dim dat_path_ As String
                 Dim gz_path_ As String
-                NO大后缀 = Application.StartupPath & "\" & TextBox1.Text
+                noext_path_ = Application.StartupPath & "\" & TextBox1.Text
                 dat_path_ = Application.StartupPath & "\" & TextBox1.Text & ".dat"
                 gz_path_ = Application.StartupPath & "\" & TextBox1.Text & ".gz"
                 My.Computer.FileSystem.RenameFile(dat_path_, TextBox1.Text & ".gz")
                 '------第四部，解压原级.gz为原级------
-                ModuleZip.DecompressFile(gz_path_, NO大后缀)
+                ModuleZip.DecompressFile(gz_path_, noext_path_)
                 '------第五（三）部，原级.gz改名为原级.dat------
                 My.Computer.FileSystem.RenameFile(gz_path_, TextBox1.Text & ".dat")
             Catch ex As Exception
-                If Not File.Exists(strDate) Then My.Computer.FileSystem.RenameFile(Application.StartupPath & "\" & TextBox1.Text & ".gz", TextBox1.Text & ".dat")
+                If Not File.Exists(strDatPath) Then My.Computer.FileSystem.RenameFile(Application.StartupPath & "\" & TextBox1.Text & ".gz", TextBox1.Text & ".dat")
                 MsgBox(ex.Message)
             End Try
         End If
@@ -269,17 +269,17 @@ Partial Public Class mitefc
 
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
         Try
-            Dim NO大后缀 As String
+            Dim noext_path_ As String
             Dim gz_path_ As String
-            NO大后缀 = Application.StartupPath & "\" & TextBox1.Text
+            noext_path_ = Application.StartupPath & "\" & TextBox1.Text
             ' This checks the unpacked file named in TextBox1, even though the message names
             ' level.
-            If Not File.Exists(NO大后缀) Then
+            If Not File.Exists(noext_path_) Then
                 MsgBox("程序目录未发现level临时文件，请先去B站看本软件教程再使用", , "防呆检测")
                 Exit Sub
             End If
             gz_path_ = Application.StartupPath & "\" & TextBox1.Text & ".gz"
-            ModuleZip.CompressFile(NO大后缀, gz_path_)
+            ModuleZip.CompressFile(noext_path_, gz_path_)
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\" & TextBox1.Text & ".dat") Then
                 My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\" & TextBox1.Text & ".dat")
             End If

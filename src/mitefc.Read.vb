@@ -163,9 +163,9 @@ Partial Public Class mitefc
         Dim promeY As Long
         Dim promeZ As Long
 
-        Dim promeWalkSpeed As Long
+        Dim promeTang As Long
 
-        Dim conversion As Int32
+        Dim expValue As Int32
 
         promeX = 0
         z1 = i_X
@@ -241,9 +241,9 @@ Partial Public Class mitefc
 
 
         ' The timer is a 4-byte big-endian count divided by 20. 2400 gives 120, shown as 2分0秒.
-        promeWalkSpeed = CLng("&H" & myHex(i_TangNiaoBing) & myHex(i_TangNiaoBing + 1) & myHex(i_TangNiaoBing + 2) & myHex(i_TangNiaoBing + 3))
-        promeWalkSpeed = promeWalkSpeed / 20
-        LabelIsTang.Text = (promeWalkSpeed \ 60) & "分" & (promeWalkSpeed Mod 60) & "秒"
+        promeTang = CLng("&H" & myHex(i_TangNiaoBing) & myHex(i_TangNiaoBing + 1) & myHex(i_TangNiaoBing + 2) & myHex(i_TangNiaoBing + 3))
+        promeTang = promeTang / 20
+        LabelIsTang.Text = (promeTang \ 60) & "分" & (promeTang Mod 60) & "秒"
 
         TextBoxV1.Text = CInt("&H" & myHex(i_V1))
         TextBoxV2.Text = CInt("&H" & myHex(i_V2))
@@ -288,10 +288,10 @@ Partial Public Class mitefc
         TextBoxInfo.AppendText(TimeOfDay & " 读取")
 
         '维度
-        Dim SubString = myHex(i_Dimension + 3)
+        Dim dimensionByte = myHex(i_Dimension + 3)
         ' Only the fourth byte is checked. An unknown value logs a failure and leaves the
         ' selection unchanged.
-        Select Case SubString
+        Select Case dimensionByte
             Case "00"
                 ComboBoxDimension.SelectedIndex = 0
             Case "FE"
@@ -301,18 +301,18 @@ Partial Public Class mitefc
             Case Else
                 TextBoxInfo.AppendText(vbNewLine & "维度读取失败！")
         End Select
-        Debug.Print(SubString)
+        Debug.Print(dimensionByte)
 
         '经验
         If myHex(i_Exp) = "FF" Then
             ' With a leading FF, only the low two bytes are used. FFEC gives (65516-65536)\20 =
             ' -1. Other values use all four bytes with no division.
-            conversion = Convert.ToInt32(CDec("&H" & myHex(i_Exp + 2) & myHex(i_Exp + 3)))
-            conversion = (conversion - 65536) \ 20
+            expValue = Convert.ToInt32(CDec("&H" & myHex(i_Exp + 2) & myHex(i_Exp + 3)))
+            expValue = (expValue - 65536) \ 20
         Else
-            conversion = Convert.ToInt32(CDec("&H" & myHex(i_Exp) & myHex(i_Exp + 1) & myHex(i_Exp + 2) & myHex(i_Exp + 3)))
+            expValue = Convert.ToInt32(CDec("&H" & myHex(i_Exp) & myHex(i_Exp + 1) & myHex(i_Exp + 2) & myHex(i_Exp + 3)))
         End If
-        TextBoxExp.Text = conversion
+        TextBoxExp.Text = expValue
 
         TextBoxInfo.AppendText(TimeOfDay & " 完成")
 
