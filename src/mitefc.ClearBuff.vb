@@ -75,7 +75,7 @@ Partial Public Class mitefc
             myHex(i) = strOne
         Next
         TextBoxInfo.AppendText(TimeOfDay + " " + "读取.dat")
-        '第六阶段：替换，获取BUFF数据、替换BUFF数据
+        '替换，获取BUFF数据、替换BUFF数据
         '因为有可能出现连续BUFF，连续的第二个BUFF长度不一，所以要寻找下一个BUFF
         Dim lngA As Long = 0 '标记“07 66 6C 65 65 69 6E 67”
         Dim lngC As Long = 0 '标记“1F 74 68 65 5F 75” 定位

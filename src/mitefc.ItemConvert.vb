@@ -44,7 +44,6 @@ Partial Public Class mitefc
         My.Computer.FileSystem.CopyFile(FilePath_LevelDat, FilePath_backup, True)
 
         FilePath_levelStr = Application.StartupPath & "\level"
-        '6 解密
         FilePath_LevelDat = Application.StartupPath & "\level.dat"
         FilePath_levelGz = Application.StartupPath & "\" & "level.gz"
 
@@ -64,7 +63,6 @@ Partial Public Class mitefc
 
         TextBoxInfo.AppendText(TimeOfDay & " 解密")
 
-        '7    序列化
         If Not My.Computer.FileSystem.FileExists(Application.StartupPath & "\level") Then
             MsgBox("没有发现缓存文件level", , "错误3") : Exit Sub
         End If

@@ -226,18 +226,11 @@ Partial Public Class mitefc
         End If
     End Sub
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
-        '第一步，备份原级。dat
-        '第二步，复制原级。dat为原级-yyyy-MM-dd-HH-mm-ss.dat
-        '第三步，原级.dat改名为原级.gz
-        '第四部，解压原级.gz为原级
-        '第五部，原级.gz改名为原级.dat
-        '------第一部，确认时间日期------
         Dim strDateTime As String
         Dim strDatPath As String
         strDateTime = Format(Now(), "yyyy_MM_dd_HH_mm_ss")
         ' The file name comes from TextBox1 as typed. An empty box gives "\.dat".
         strDatPath = Application.StartupPath & "\" & TextBox1.Text & ".dat" '当前目录
-        '------第二步，复制原级。dat为原级-yyyy-MM-dd-HH-mm-ss.dat------
 
         If Not System.IO.File.Exists(Application.StartupPath & "\" & TextBox1.Text & ".dat") Then
             MsgBox("程序目录下，" & TextBox1.Text & ".dat存档文件不存在")
@@ -247,7 +240,6 @@ Partial Public Class mitefc
             Dim strBak As String
             strBak = Application.StartupPath & "\【备份】\" & strBakName
             My.Computer.FileSystem.CopyFile(strDatPath, strBak, True)
-            '------第三（二）步，原级.dat改名为原级.gz------
             Try
                 Dim noext_path_ As String
                 Dim dat_path_ As String
@@ -256,9 +248,7 @@ Partial Public Class mitefc
                 dat_path_ = Application.StartupPath & "\" & TextBox1.Text & ".dat"
                 gz_path_ = Application.StartupPath & "\" & TextBox1.Text & ".gz"
                 My.Computer.FileSystem.RenameFile(dat_path_, TextBox1.Text & ".gz")
-                '------第四部，解压原级.gz为原级------
                 ModuleZip.DecompressFile(gz_path_, noext_path_)
-                '------第五（三）部，原级.gz改名为原级.dat------
                 My.Computer.FileSystem.RenameFile(gz_path_, TextBox1.Text & ".dat")
             Catch ex As Exception
                 If Not File.Exists(strDatPath) Then My.Computer.FileSystem.RenameFile(Application.StartupPath & "\" & TextBox1.Text & ".gz", TextBox1.Text & ".dat")
